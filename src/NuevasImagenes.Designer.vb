@@ -1,0 +1,249 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class NuevasImagenes
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NuevasImagenes))
+        Me.p4 = New System.Windows.Forms.Panel
+        Me.p1 = New System.Windows.Forms.Panel
+        Me.p3 = New System.Windows.Forms.Panel
+        Me.p2 = New System.Windows.Forms.Panel
+        Me.btnAceptar = New System.Windows.Forms.Button
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.pmenu1 = New System.Windows.Forms.Panel
+        Me.titulo = New System.Windows.Forms.Label
+        Me.btnClose = New System.Windows.Forms.Panel
+        Me.phide = New System.Windows.Forms.Panel
+        Me.icls0 = New System.Windows.Forms.Panel
+        Me.icls1 = New System.Windows.Forms.Panel
+        Me.novedades = New System.Windows.Forms.RichTextBox
+        Me.p2.SuspendLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pmenu1.SuspendLayout()
+        Me.phide.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'p4
+        '
+        Me.p4.BackColor = System.Drawing.Color.Transparent
+        Me.p4.BackgroundImage = CType(resources.GetObject("p4.BackgroundImage"), System.Drawing.Image)
+        Me.p4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.p4.Dock = System.Windows.Forms.DockStyle.Right
+        Me.p4.Location = New System.Drawing.Point(366, 46)
+        Me.p4.Name = "p4"
+        Me.p4.Size = New System.Drawing.Size(14, 338)
+        Me.p4.TabIndex = 22
+        '
+        'p1
+        '
+        Me.p1.BackColor = System.Drawing.Color.Transparent
+        Me.p1.BackgroundImage = CType(resources.GetObject("p1.BackgroundImage"), System.Drawing.Image)
+        Me.p1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.p1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.p1.Location = New System.Drawing.Point(14, 36)
+        Me.p1.Name = "p1"
+        Me.p1.Size = New System.Drawing.Size(366, 10)
+        Me.p1.TabIndex = 20
+        '
+        'p3
+        '
+        Me.p3.BackColor = System.Drawing.Color.Transparent
+        Me.p3.BackgroundImage = CType(resources.GetObject("p3.BackgroundImage"), System.Drawing.Image)
+        Me.p3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.p3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.p3.Location = New System.Drawing.Point(0, 36)
+        Me.p3.Name = "p3"
+        Me.p3.Size = New System.Drawing.Size(14, 348)
+        Me.p3.TabIndex = 19
+        '
+        'p2
+        '
+        Me.p2.BackColor = System.Drawing.Color.Transparent
+        Me.p2.BackgroundImage = CType(resources.GetObject("p2.BackgroundImage"), System.Drawing.Image)
+        Me.p2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.p2.Controls.Add(Me.btnAceptar)
+        Me.p2.Controls.Add(Me.PictureBox1)
+        Me.p2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.p2.Location = New System.Drawing.Point(0, 384)
+        Me.p2.Name = "p2"
+        Me.p2.Size = New System.Drawing.Size(380, 76)
+        Me.p2.TabIndex = 18
+        '
+        'btnAceptar
+        '
+        Me.btnAceptar.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnAceptar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnAceptar.Font = New System.Drawing.Font("Verdana", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAceptar.ForeColor = System.Drawing.Color.Black
+        Me.btnAceptar.Image = CType(resources.GetObject("btnAceptar.Image"), System.Drawing.Image)
+        Me.btnAceptar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnAceptar.Location = New System.Drawing.Point(115, 18)
+        Me.btnAceptar.MaximumSize = New System.Drawing.Size(150, 40)
+        Me.btnAceptar.MinimumSize = New System.Drawing.Size(150, 40)
+        Me.btnAceptar.Name = "btnAceptar"
+        Me.btnAceptar.Size = New System.Drawing.Size(150, 40)
+        Me.btnAceptar.TabIndex = 28
+        Me.btnAceptar.Text = "Aceptar"
+        Me.btnAceptar.UseVisualStyleBackColor = True
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(-475, 21)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(32, 32)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PictureBox1.TabIndex = 26
+        Me.PictureBox1.TabStop = False
+        '
+        'pmenu1
+        '
+        Me.pmenu1.BackgroundImage = CType(resources.GetObject("pmenu1.BackgroundImage"), System.Drawing.Image)
+        Me.pmenu1.Controls.Add(Me.titulo)
+        Me.pmenu1.Controls.Add(Me.btnClose)
+        Me.pmenu1.Controls.Add(Me.phide)
+        Me.pmenu1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pmenu1.Location = New System.Drawing.Point(0, 0)
+        Me.pmenu1.Name = "pmenu1"
+        Me.pmenu1.Size = New System.Drawing.Size(380, 36)
+        Me.pmenu1.TabIndex = 21
+        '
+        'titulo
+        '
+        Me.titulo.AutoSize = True
+        Me.titulo.BackColor = System.Drawing.Color.Transparent
+        Me.titulo.Font = New System.Drawing.Font("Verdana", 14.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.titulo.ForeColor = System.Drawing.Color.Silver
+        Me.titulo.Location = New System.Drawing.Point(13, 7)
+        Me.titulo.Name = "titulo"
+        Me.titulo.Size = New System.Drawing.Size(282, 23)
+        Me.titulo.TabIndex = 9
+        Me.titulo.Text = "Últimas imágenes añadidas.."
+        '
+        'btnClose
+        '
+        Me.btnClose.BackColor = System.Drawing.Color.Transparent
+        Me.btnClose.BackgroundImage = CType(resources.GetObject("btnClose.BackgroundImage"), System.Drawing.Image)
+        Me.btnClose.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btnClose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnClose.Dock = System.Windows.Forms.DockStyle.Right
+        Me.btnClose.Location = New System.Drawing.Point(327, 0)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(53, 36)
+        Me.btnClose.TabIndex = 1
+        '
+        'phide
+        '
+        Me.phide.BackColor = System.Drawing.Color.Maroon
+        Me.phide.Controls.Add(Me.icls0)
+        Me.phide.Controls.Add(Me.icls1)
+        Me.phide.Location = New System.Drawing.Point(74, 12)
+        Me.phide.Name = "phide"
+        Me.phide.Size = New System.Drawing.Size(150, 61)
+        Me.phide.TabIndex = 19
+        Me.phide.Visible = False
+        '
+        'icls0
+        '
+        Me.icls0.BackColor = System.Drawing.Color.Transparent
+        Me.icls0.BackgroundImage = CType(resources.GetObject("icls0.BackgroundImage"), System.Drawing.Image)
+        Me.icls0.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.icls0.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.icls0.Location = New System.Drawing.Point(18, 13)
+        Me.icls0.Name = "icls0"
+        Me.icls0.Size = New System.Drawing.Size(53, 36)
+        Me.icls0.TabIndex = 2
+        '
+        'icls1
+        '
+        Me.icls1.BackColor = System.Drawing.Color.Transparent
+        Me.icls1.BackgroundImage = CType(resources.GetObject("icls1.BackgroundImage"), System.Drawing.Image)
+        Me.icls1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.icls1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.icls1.Location = New System.Drawing.Point(77, 13)
+        Me.icls1.Name = "icls1"
+        Me.icls1.Size = New System.Drawing.Size(53, 36)
+        Me.icls1.TabIndex = 2
+        '
+        'novedades
+        '
+        Me.novedades.BackColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(33, Byte), Integer))
+        Me.novedades.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.novedades.DetectUrls = False
+        Me.novedades.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.novedades.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.novedades.ForeColor = System.Drawing.Color.Silver
+        Me.novedades.Location = New System.Drawing.Point(14, 46)
+        Me.novedades.Name = "novedades"
+        Me.novedades.ReadOnly = True
+        Me.novedades.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.Vertical
+        Me.novedades.Size = New System.Drawing.Size(352, 338)
+        Me.novedades.TabIndex = 23
+        Me.novedades.Text = "No hay novedades"
+        '
+        'NuevasImagenes
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(44, Byte), Integer), CType(CType(44, Byte), Integer), CType(CType(44, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(380, 460)
+        Me.Controls.Add(Me.novedades)
+        Me.Controls.Add(Me.p4)
+        Me.Controls.Add(Me.p1)
+        Me.Controls.Add(Me.p3)
+        Me.Controls.Add(Me.p2)
+        Me.Controls.Add(Me.pmenu1)
+        Me.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ForeColor = System.Drawing.Color.Silver
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MaximumSize = New System.Drawing.Size(380, 460)
+        Me.MinimizeBox = False
+        Me.MinimumSize = New System.Drawing.Size(380, 460)
+        Me.Name = "NuevasImagenes"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Prometeo"
+        Me.p2.ResumeLayout(False)
+        Me.p2.PerformLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pmenu1.ResumeLayout(False)
+        Me.pmenu1.PerformLayout()
+        Me.phide.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents p4 As System.Windows.Forms.Panel
+    Friend WithEvents p1 As System.Windows.Forms.Panel
+    Friend WithEvents p3 As System.Windows.Forms.Panel
+    Friend WithEvents p2 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pmenu1 As System.Windows.Forms.Panel
+    Friend WithEvents phide As System.Windows.Forms.Panel
+    Friend WithEvents icls0 As System.Windows.Forms.Panel
+    Friend WithEvents icls1 As System.Windows.Forms.Panel
+    Friend WithEvents titulo As System.Windows.Forms.Label
+    Friend WithEvents btnClose As System.Windows.Forms.Panel
+    Friend WithEvents novedades As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnAceptar As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,55 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ptop As System.Windows.Forms.Panel
+    Friend WithEvents pmain As System.Windows.Forms.Panel
+    Friend WithEvents pbordedown As System.Windows.Forms.Panel
+    Friend WithEvents pborderight As System.Windows.Forms.Panel
+    Friend WithEvents pbordeleft As System.Windows.Forms.Panel
+    Friend WithEvents phide As System.Windows.Forms.Panel
+    Friend WithEvents imin0 As System.Windows.Forms.Panel
+    Friend WithEvents imin1 As System.Windows.Forms.Panel
+    Friend WithEvents imax0 As System.Windows.Forms.Panel
+    Friend WithEvents imax1 As System.Windows.Forms.Panel
+    Friend WithEvents icls0 As System.Windows.Forms.Panel
+    Friend WithEvents icls1 As System.Windows.Forms.Panel
+    Friend WithEvents iMoradoClaro As System.Windows.Forms.Panel
+    Friend WithEvents iMoradoOsc As System.Windows.Forms.Panel
+    Friend WithEvents pmenu0 As System.Windows.Forms.Panel
+    Friend WithEvents pmenu1 As System.Windows.Forms.Panel
+    Friend WithEvents btnMin As System.Windows.Forms.Panel
+    Friend WithEvents btnMax As System.Windows.Forms.Panel
+    Friend WithEvents btnClose As System.Windows.Forms.Panel
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ArchivoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalirDelProgramaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents modoLista As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents modoParrilla As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuJuegos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents modoJuegos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BTN_ADD_J1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AyudaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcercaDeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BuscarActualizacionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents WebOficialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents panelCarga As System.Windows.Forms.Panel
+    Friend WithEvents textoCarga As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tcontrol As System.Windows.Forms.Timer
+    Friend WithEvents pVisorLista As System.Windows.Forms.Panel
+    Friend WithEvents tip As System.Windows.Forms.ToolTip
+    Friend WithEvents nicon As System.Windows.Forms.NotifyIcon
+    Friend WithEvents menuProgramas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents modoProgramas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BTN_ADD_P1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tituloPrograma As System.Windows.Forms.Label
+    Friend WithEvents miniLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents pmenu2 As System.Windows.Forms.Panel
+    Friend WithEvents isombra As System.Windows.Forms.PictureBox
+    Friend WithEvents BTN_ADD_P2 As System.Windows.Forms.PictureBox
+End Class
