@@ -1,4 +1,3 @@
-Imports PhoenixGraphics
 Imports System.IO
 
 Public Class NuevasImagenes  

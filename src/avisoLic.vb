@@ -138,10 +138,10 @@ Public Class avisoLic
                     ' The file is copied only after it validates for this computer, and it
                     ' overwrites any existing licence file. On failure the window stays open.
                     My.Computer.FileSystem.CopyFile(openFileDialog1.FileName, getArchivoLicEquipo(), True)
-                    mybox(notifyicon.information, traducir("LICENCIA CORRECTA", False), traducir("Gracias por activar el programa.", False))
+                    mybox(Msg.information, traducir("LICENCIA CORRECTA", False), traducir("Gracias por activar el programa.", False))
                     Me.volver()
                 Else
-                    mybox(notifyicon.error, traducir("LICENCIA INCORRECTA", False), traducir("El archivo de licencia seleccionado no es valido para este equipo.", False))
+                    mybox(Msg.err, traducir("LICENCIA INCORRECTA", False), traducir("El archivo de licencia seleccionado no es valido para este equipo.", False))
                 End If
             End If
         Catch ex As Exception

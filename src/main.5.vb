@@ -185,7 +185,7 @@ Partial Public Class main
                         Dim win As New configGame
                         generarCaratulaND()
                         win.VER_BORRAR = True
-                        win.tNOMBRE.Text = normalizar(nombre)
+                        win.tNOMBRE.Text = Sistema.normalizar(nombre)
                         win.tIMAGEN.Text = imagen
                         win.previewCaratula.Load(imagen)
                         win.tFILE.Text = file

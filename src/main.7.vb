@@ -620,8 +620,8 @@ Partial Public Class main
         focoListaOff = False
     End Sub
 
-    Friend WithEvents pbordetop, pbuscador As System.Windows.Forms.Panel
-    Friend WithEvents verStats, istats1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbordetop As System.Windows.Forms.Panel
+    Friend WithEvents verStats As System.Windows.Forms.PictureBox
 
     ''' <summary>
     ''' Reloading happens only while filtroActivado is set, so the selection can be changed in code

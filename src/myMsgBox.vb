@@ -84,3 +84,9 @@ Public Class myMsgBox
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 End Class
+
+''' <summary>Tipo de mensaje de myMsgBox (primer argumento de mybox).</summary>
+Public Enum Msg
+    information = 1
+    err = 2
+End Enum
