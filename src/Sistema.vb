@@ -373,6 +373,7 @@ fin:
         'o actualizado sus datos
         If Not BORRAR_FICHA Then
             'Actualizamos los datos del fichero
+            IMG = IMG.Replace("\", Path.DirectorySeparatorChar)
             IMG = Path.GetFileName(Path.GetDirectoryName(IMG)) & "\" & Path.GetFileNameWithoutExtension(IMG)
             If i = -1 Then
                 'El juego original no estaba en el fichero asi que 
@@ -730,7 +731,7 @@ fin:
                 If utf8_BOM.Text = "" Then
                     utf8_BOM.Text = ListaGeneros.Items(i).ToString.ToUpper
                 Else
-                    utf8_BOM.Text += vbCr & ListaGeneros.Items(i).ToString.ToUpper
+                    utf8_BOM.Text += vbLf & ListaGeneros.Items(i).ToString.ToUpper
                 End If
                 i += 1
             Loop
@@ -977,7 +978,7 @@ fin:
             If utf8_BOM.Text = "" Then
                 utf8_BOM.Text = titulo
             Else
-                utf8_BOM.Text += vbCr & titulo
+                utf8_BOM.Text += vbLf & titulo
             End If
         End If
         Try
@@ -1045,7 +1046,7 @@ fin:
                 If utf8_BOM.Text = "" Then
                     utf8_BOM.Text = array(i).ToString
                 Else
-                    utf8_BOM.Text += vbCr & array(i).ToString
+                    utf8_BOM.Text += vbLf & array(i).ToString
                 End If
                 i += 1
             Loop

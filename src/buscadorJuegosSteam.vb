@@ -98,6 +98,7 @@ Public Class buscadorJuegosSteam
         aviso_procesando.Visible = True
         Application.DoEvents()
         lista_ejecutables.Items.Clear()
+        lista_paths.Items.Clear()
         pExes.Visible = False
         ' This is cleared so Aceptar cannot reuse an executable chosen for a previous game.
         SELECCIONADO = ""

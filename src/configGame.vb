@@ -221,9 +221,9 @@ Public Class configGame
     End Sub
     Private Sub tParametros_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles tParametros.LinkClicked
         PARAMETROS_ACTUAL = GET_PARAMETROS(tNOMBRE.Text)
-        If PARAMETROS_ACTUAL = "NULL" Then
+        If PARAMETROS_ACTUAL.ToUpper = "NULL" Then
             Dim PA2 As String = GET_PARAMETROS(tNOMBRE.Text)
-            If PA2 = "NULL" Then
+            If PA2.ToUpper = "NULL" Then
                 PARAMETROS_ACTUAL = InputBox("Introduce los parámetros de lanzamiento:", "Parámetros", "")
             Else
                 PARAMETROS_ACTUAL = InputBox("Introduce los parámetros de lanzamiento:", "Parámetros", PA2)
@@ -325,7 +325,7 @@ Public Class configGame
             mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar una imagen valida."))
             tIMAGEN.Text = ""
         Else
-            previewCaratula.Load(tIMAGEN.Text)
+            previewCaratula.Load(tIMAGEN.Text.Replace("\", IO.Path.DirectorySeparatorChar))
         End If
     End Sub
 
@@ -368,9 +368,10 @@ Public Class configGame
                             tIMAGEN.Text = ""
                         End If
                         If My.Computer.FileSystem.FileExists(tIMAGEN.Text) Then
-                            previewCaratula.Load(tIMAGEN.Text)
+                            previewCaratula.Load(tIMAGEN.Text.Replace("\", IO.Path.DirectorySeparatorChar))
                         End If
-                        pGENEROS.Text = generos
+                        tGENEROS.Text = generos
+                        sr.Close()
                         Return True
                     End If
                 End While
@@ -378,12 +379,12 @@ Public Class configGame
                 tFILE.Text = F
                 tNOMBRE.Text = normalizar(N)
                 tIMAGEN.Text = ""
-                pGENEROS.Text = G
+                tGENEROS.Text = G
             Catch ex As Exception
                 tFILE.Text = F
                 tNOMBRE.Text = normalizar(N)
                 tIMAGEN.Text = ""
-                pGENEROS.Text = G
+                tGENEROS.Text = G
             End Try
             PARAMETROS_ACTUAL = GET_PARAMETROS(tNOMBRE.Text)
             Return True

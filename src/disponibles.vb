@@ -443,7 +443,7 @@ inicio:
         If My.Computer.FileSystem.FileExists(ULTIMA_IMAGEN) Then
 
             Try
-                iAUX.Load(ULTIMA_IMAGEN)
+                iAUX.Load(ULTIMA_IMAGEN.Replace("\", IO.Path.DirectorySeparatorChar))
                 FALLO_IMAGEN = False
             Catch ex As Exception
                 GoTo descargar
@@ -458,7 +458,7 @@ descargar:
         If getFileFromserver(imagen, ULTIMA_IMAGEN) Then
 
             Try
-                iAUX.Load(ULTIMA_IMAGEN)
+                iAUX.Load(ULTIMA_IMAGEN.Replace("\", IO.Path.DirectorySeparatorChar))
                 FALLO_IMAGEN = False
             Catch ex As Exception
                 iAUX.Image = iPreviewND.Image
@@ -557,7 +557,7 @@ terminar:
 
             If My.Computer.FileSystem.FileExists(ULTIMA_IMAGEN) Then
                 Try
-                    previewCaratula.Load(ULTIMA_IMAGEN)
+                    previewCaratula.Load(ULTIMA_IMAGEN.Replace("\", IO.Path.DirectorySeparatorChar))
                     FALLO_IMAGEN = False
                 Catch ex As Exception
 
@@ -575,7 +575,7 @@ descargar:
                 If getFileFromserver(clave, ULTIMA_IMAGEN) = True Then
 
                     Try
-                        previewCaratula.Load(ULTIMA_IMAGEN)
+                        previewCaratula.Load(ULTIMA_IMAGEN.Replace("\", IO.Path.DirectorySeparatorChar))
                         FALLO_IMAGEN = False
                     Catch ex As Exception
                         previewCaratula.Image = iPreviewND.Image

@@ -19,10 +19,10 @@ Public Class elemPopUp
         ' If the cover fails, nd.png from the cover folder is used; if that fails too, the image
         ' stays empty.
         Try
-            preview.Load(img)
+            preview.Load(img.Replace("\", IO.Path.DirectorySeparatorChar))
         Catch ex As Exception
             Try
-                preview.Load(Sistema.d_caratulas & "nd.png")
+                preview.Load((Sistema.d_caratulas & "nd.png").Replace("\", IO.Path.DirectorySeparatorChar))
             Catch ex2 As Exception
 
             End Try

@@ -40,7 +40,7 @@ Public Class galeria
     ''' </summary>
     Public Sub New(ByVal fimg As String)
         InitializeComponent()
-        imagenCargada.Load(fimg)
+        imagenCargada.Load(fimg.Replace("\", IO.Path.DirectorySeparatorChar))
         imagenCargada.SizeMode = PictureBoxSizeMode.Zoom
     End Sub
     Public Sub cerrar()

@@ -454,7 +454,7 @@ Partial Public Class main
                 goCFG.OPC_Shortcut1.Checked = True
                 goCFG.OPC_Shortcut2.Checked = True
                 shortcuts_Escritorio(goCFG.OPC_Shortcut1.Checked)
-                shortcuts_Escritorio(goCFG.OPC_Shortcut2.Checked)
+                shortcuts_InicioRapido(goCFG.OPC_Shortcut2.Checked)
             End If
 
 

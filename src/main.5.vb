@@ -187,7 +187,7 @@ Partial Public Class main
                         win.VER_BORRAR = True
                         win.tNOMBRE.Text = Sistema.normalizar(nombre)
                         win.tIMAGEN.Text = imagen
-                        win.previewCaratula.Load(imagen)
+                        win.previewCaratula.Load(imagen.Replace("\", IO.Path.DirectorySeparatorChar))
                         win.tFILE.Text = file
                         win.cargarListaGeneros()
                         win.tGENEROS.Text = generos
@@ -386,7 +386,7 @@ Partial Public Class main
                             w.tiempoUSO.Text = "Ver estadísticas."
                         End If
 
-                        w.poster.Load(nIMAGEN)
+                        w.poster.Load(nIMAGEN.Replace("\", IO.Path.DirectorySeparatorChar))
 
                         If My.Computer.FileSystem.FileExists(fichaJuego) Or fichaJuego.ToLower.StartsWith("steam://") Then
                             w.FILE_TO_PLAY = fichaJuego

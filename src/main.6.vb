@@ -173,7 +173,7 @@ Partial Public Class main
                     salvar.Save(ruta, System.Drawing.Imaging.ImageFormat.Jpeg)
 
                     Dim preview As capturas = New capturas
-                    preview.preview.Load(ruta)
+                    preview.preview.Load(ruta.Replace("\", IO.Path.DirectorySeparatorChar))
                     preview.preview.SizeMode = PictureBoxSizeMode.Zoom
                     If preview.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         If preview.opc1.Checked = True Then

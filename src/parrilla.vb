@@ -18,7 +18,7 @@ Public Class parrilla
         Try
             Dim miniatura As PictureBox = New PictureBox()
             ' If the image cannot be loaded, the exception is swallowed and no thumbnail is added.
-            miniatura.Load(img)
+            miniatura.Load(img.Replace("\", IO.Path.DirectorySeparatorChar))
             Application.DoEvents()
             Threading.Thread.Sleep(1)
 

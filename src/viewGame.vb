@@ -73,7 +73,7 @@ Public Class viewGame
     Public Sub accionPlay()
         'Comprobar si es un archivo != NULL o steam://
         Dim PARAM As String = GET_PARAMETROS(titulo.Text)
-        If PARAM = "NULL" Then
+        If PARAM.ToUpper = "NULL" Then
             PARAM = ""
         End If
         If My.Computer.FileSystem.FileExists(FILE_TO_PLAY) Or FILE_TO_PLAY.ToLower.StartsWith("steam://") Then
