@@ -347,8 +347,7 @@ fin:
         Dim IMAGES As New ArrayList
         Dim GENEROS As New ArrayList
 
-        F_OLD = F_OLD.ToLower
-        F_NEW = F_NEW.ToLower
+        ' Paths keep their case (a case-sensitive file system needs it) and are matched ignoring it.
         If F_NEW = "" Then F_NEW = F_OLD
         '
         'Cargando los datos del fichero correspondiente
@@ -357,7 +356,7 @@ fin:
             Do Until copiarPrograma.EndOfStream
                 Dim DATO() As String = copiarPrograma.ReadLine.Split("·")
                 NOMBRES.Add(DATO(0))
-                FICHEROS.Add(DATO(1).ToLower)
+                FICHEROS.Add(DATO(1))
                 IMAGES.Add(DATO(2))
                 GENEROS.Add(DATO(3))
             Loop
@@ -367,7 +366,7 @@ fin:
         End Try
 
         'Buscando la posición del elemento en la lista
-        Dim i As Integer = FICHEROS.IndexOf(F_OLD)
+        Dim i As Integer = FICHEROS.Cast(Of String).ToList.FindIndex(Function(f) f.ToLower = F_OLD.ToLower)
 
         'Eliminando de la lista el juego que queremos borrar 
         'o actualizado sus datos

@@ -60,6 +60,8 @@ Public Class myDownloadDialog
 #Region " CLASE: PRINCIPAL "
     Private Sub mainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cargarIdioma()
+        ' The download starts once the window has its handle, so the worker's Invoke calls can reach it.
+        BGW.RunWorkerAsync()
     End Sub
 #End Region
 
@@ -136,7 +138,6 @@ Public Class myDownloadDialog
             FORIGEN = ORIGEN
             FDESTINO = DESTINO
             btnCancel.Enabled = CANCELABLE
-            BGW.RunWorkerAsync()
         Catch ex As Exception
             Sistema.MostrarExcepcion(ex.Message)
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
