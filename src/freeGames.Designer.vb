@@ -176,6 +176,7 @@ Partial Class freeGames
         Me.VisorParrilla.Name = "VisorParrilla"
         Me.VisorParrilla.Size = New System.Drawing.Size(862, 473)
         Me.VisorParrilla.TabIndex = 30
+        Me.VisorParrilla.Tag = "galeria"
         '
         'freeGames
         '

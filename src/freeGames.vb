@@ -102,6 +102,7 @@ Public Class freeGames
                 End If
             Loop
             lector.Close() 'cerramos el stream de lectura
+            VisorParrilla.hacerZoom(TAMAÑO_GLOBAL)
         Catch ex As Exception
 
         End Try

@@ -274,6 +274,10 @@ Partial Public Class main
             Exit Sub
         End If
     End Sub
+    Private Sub JuegosGratuitosToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles JuegosGratuitosToolStripMenuItem.Click
+        Dim FG As New freeGames
+        FG.ShowDialog()
+    End Sub
     Public Sub COMENZAR_Monitorizacion(ByVal F As String)
         ' Starting a new session first saves the running one, so only one title is timed at a
         ' time.

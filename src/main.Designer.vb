@@ -70,6 +70,7 @@ Partial Class main
         Me.VerPanelDeSoporteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.ÚltimasImágenesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.JuegosGratuitosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.sepMenuRegistrar = New System.Windows.Forms.ToolStripSeparator()
         Me.btnMenuRegistrar = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
@@ -738,7 +739,7 @@ Partial Class main
         '
         'AyudaToolStripMenuItem
         '
-        Me.AyudaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AcercaDeToolStripMenuItem, Me.ToolStripSeparator4, Me.BuscarActualizacionesToolStripMenuItem, Me.VerPanelDeSoporteToolStripMenuItem, Me.ToolStripSeparator2, Me.ÚltimasImágenesToolStripMenuItem, Me.sepMenuRegistrar, Me.btnMenuRegistrar, Me.ToolStripSeparator5, Me.WebOficialToolStripMenuItem, Me.ToolStripSeparator3, Me.LicenciaDeUsoToolStripMenuItem})
+        Me.AyudaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AcercaDeToolStripMenuItem, Me.ToolStripSeparator4, Me.BuscarActualizacionesToolStripMenuItem, Me.VerPanelDeSoporteToolStripMenuItem, Me.ToolStripSeparator2, Me.ÚltimasImágenesToolStripMenuItem, Me.JuegosGratuitosToolStripMenuItem, Me.sepMenuRegistrar, Me.btnMenuRegistrar, Me.ToolStripSeparator5, Me.WebOficialToolStripMenuItem, Me.ToolStripSeparator3, Me.LicenciaDeUsoToolStripMenuItem})
         Me.AyudaToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AyudaToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.AyudaToolStripMenuItem.Name = "AyudaToolStripMenuItem"
@@ -778,6 +779,12 @@ Partial Class main
         Me.ÚltimasImágenesToolStripMenuItem.Name = "ÚltimasImágenesToolStripMenuItem"
         Me.ÚltimasImágenesToolStripMenuItem.Size = New System.Drawing.Size(261, 24)
         Me.ÚltimasImágenesToolStripMenuItem.Text = "Últimas imágenes añadidas.."
+        '
+        'JuegosGratuitosToolStripMenuItem
+        '
+        Me.JuegosGratuitosToolStripMenuItem.Name = "JuegosGratuitosToolStripMenuItem"
+        Me.JuegosGratuitosToolStripMenuItem.Size = New System.Drawing.Size(261, 24)
+        Me.JuegosGratuitosToolStripMenuItem.Text = "Juegos gratuitos.."
         '
         'sepMenuRegistrar
         '

@@ -38,6 +38,7 @@ Partial Public Class main
     Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents VerImágenesExportadasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ÚltimasImágenesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JuegosGratuitosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents sepMenuRegistrar As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tmonitorizacion As System.Windows.Forms.Timer
     Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator

@@ -173,7 +173,7 @@ Namespace PhoenixGraphics.Windows.Forms
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Draw(e.Graphics, New Rectangle(Padding.Left, Padding.Top, ClientSize.Width - Padding.Horizontal, ClientSize.Height - Padding.Vertical))
+            Draw(e.Graphics, Area())
         End Sub
 
         Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
@@ -193,7 +193,9 @@ Namespace PhoenixGraphics.Windows.Forms
 
         ' ---- geometry ----
 
-        Private lastArea As Rectangle
+        Private Function Area() As Rectangle
+            Return New Rectangle(Padding.Left, Padding.Top, ClientSize.Width - Padding.Horizontal, ClientSize.Height - Padding.Vertical)
+        End Function
 
         Private Function Squash() As Single
             Return CSng(Math.Max(0.05, Math.Sin(Inclination)))
@@ -249,10 +251,11 @@ Namespace PhoenixGraphics.Windows.Forms
         End Function
 
         Private Function ItemAt(ByVal p As Point) As PieChartItem
-            Dim r As Single = RadiusIn(lastArea)
+            Dim area As Rectangle = Me.Area()
+            Dim r As Single = RadiusIn(area)
             Dim angulos As List(Of Single()) = Angles()
             For i As Integer = 0 To Items.Count - 1
-                Dim c As PointF = SliceCentre(lastArea, Items(i), angulos(i))
+                Dim c As PointF = SliceCentre(area, Items(i), angulos(i))
                 Dim dx As Double = p.X - c.X
                 Dim dy As Double = (p.Y - c.Y) / Squash()
                 If dx * dx + dy * dy > r * r Then Continue For
@@ -271,7 +274,6 @@ Namespace PhoenixGraphics.Windows.Forms
         End Function
 
         Private Sub Draw(ByVal g As Graphics, ByVal area As Rectangle)
-            lastArea = area
             If Items.Count = 0 OrElse area.Width <= 0 OrElse area.Height <= 0 Then Return
             g.SmoothingMode = SmoothingMode.AntiAlias
             Dim r As Single = RadiusIn(area)

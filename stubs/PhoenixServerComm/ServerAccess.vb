@@ -8,7 +8,7 @@ Namespace PhoenixServerComm
     Public Class ServerAccess
 
         Private Shared ReadOnly estilos As String() = {"caratulas", "iconos"}
-        Private Shared ReadOnly d_programa As String = AppDomain.CurrentDomain.BaseDirectory
+        Private Shared ReadOnly d_programa As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar) & "\"
 
         ''' <summary>The style of a cover key "style\name"; "" or an unknown style gives the default one.</summary>
         Public Function getEstilo(ByVal clave As String) As String

@@ -1,0 +1,64 @@
+''' <summary>The program's data files, kept with its own AES and DES.</summary>
+Public Class DatosTests
+
+    <Fact>
+    Public Sub LosGenerosSeGuardanCifradosYVuelvenUnoPorLinea()
+        BorrarDatos()
+        Dim editor As New ListBox
+        editor.Items.AddRange({"Acción", "Rol", "Puzzle"})
+        Assert.True(Sistema.guardarListaGeneros(editor))
+        Assert.DoesNotContain("ROL", File.ReadAllText(Sistema.f_generos))
+
+        Dim leidos As New ListBox
+        Sistema.cargarListaGeneros(leidos, False, False, -1)
+        Assert.Equal({"ACCIÓN", "ROL", "PUZZLE"}, leidos.Items.Cast(Of String).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub UnFicheroDeGenerosCifradoConOtraClaveDaLosGenerosDeSiempre()
+        BorrarDatos()
+        File.WriteAllText(Sistema.f_generos, AES.CicloEncriptar("ROL", "otra clave", 1))
+        Dim leidos As New ListBox
+        Sistema.cargarListaGeneros(leidos, False, False, -1)
+        Assert.Contains("PUZZLE", leidos.Items.Cast(Of String))
+        Assert.True(leidos.Items.Count > 20)
+    End Sub
+
+    <Fact>
+    Public Sub ElModoDeLanzamientoSeRecuerdaParaCadaEntrada()
+        BorrarDatos()
+        Sistema.guardarOpcionesLanzamiento("/juegos/Alfa/alfa.exe", 2)
+        Sistema.guardarOpcionesLanzamiento("/juegos/Beta/beta.exe", 1)
+        Sistema.guardarOpcionesLanzamiento("/juegos/Gamma/gamma.exe", 2)
+        Assert.Equal(2, Sistema.cargarOpcionesLanzamiento("/juegos/Alfa/alfa.exe"))
+        Assert.Equal(1, Sistema.cargarOpcionesLanzamiento("/juegos/Beta/beta.exe"))
+        Assert.Equal(2, Sistema.cargarOpcionesLanzamiento("/juegos/Gamma/gamma.exe"))
+    End Sub
+
+    <Fact>
+    Public Sub LasSolicitudesDeCaratulaSeRecuerdan()
+        BorrarDatos()
+        Sistema.añadirSolicitudCaratula("Doom")
+        Sistema.añadirSolicitudCaratula("Portal")
+        Assert.True(Sistema.existeSolicitudCaratula("DOOM"))
+        Assert.True(Sistema.existeSolicitudCaratula("portal"))
+        Assert.False(Sistema.existeSolicitudCaratula("Halo"))
+    End Sub
+
+    <Fact>
+    Public Sub LaContrasenaDelCibercafeVuelveDelFicheroDeConfiguracion()
+        BorrarDatos()
+        Sistema.fileDATOS = Sistema.f_juegos
+        Using d As New Dialogos, m As New main
+            d.Responder(Of ningunjuego)(Sub(n) n.DialogResult = DialogResult.OK)
+            Sistema.CIBER_ADM_PASS = "Clave=Secreta"
+            m.guardarCfg()
+            Assert.DoesNotContain("Secreta", File.ReadAllText(Sistema.f_cfg))
+            Sistema.CIBER_ADM_PASS = ""
+            m.cargarCfg()
+            Assert.Equal("Clave=Secreta", Sistema.CIBER_ADM_PASS)
+        End Using
+        Sistema.CIBER_ADM_PASS = ""
+    End Sub
+
+End Class

@@ -1,0 +1,84 @@
+''' <summary>
+''' Answers, in order, the modal windows that a job opens: each step waits for a window of its
+''' type and acts on it. A window that no step waits for is cancelled and noted in Inesperados.
+''' </summary>
+Friend Class Dialogos
+    Implements IDisposable
+
+    Private ReadOnly reloj As New Timer With {.Interval = 100}
+    Private ReadOnly pasos As New Queue(Of Tuple(Of Type, Action(Of Form)))
+    Private ReadOnly vistos As New HashSet(Of Form)
+    Public ReadOnly Inesperados As New List(Of String)
+
+    Public Sub New()
+        AddHandler reloj.Tick, AddressOf Mirar
+        reloj.Start()
+    End Sub
+
+    Public Function Responder(Of T As Form)(ByVal accion As Action(Of T)) As Dialogos
+        pasos.Enqueue(Tuple.Create(GetType(T), New Action(Of Form)(Sub(f) accion(DirectCast(f, T)))))
+        Return Me
+    End Function
+
+    Public ReadOnly Property Pendientes As Integer
+        Get
+            Return pasos.Count
+        End Get
+    End Property
+
+    ''' <summary>Pumps messages until every step has been taken or the time runs out.</summary>
+    Public Sub Esperar(Optional ByVal segundos As Integer = 20)
+        Dim fin As Date = Now.AddSeconds(segundos)
+        Do While pasos.Count > 0 AndAlso Now < fin
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Private Sub Mirar(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible OrElse Not f.Modal OrElse vistos.Contains(f) Then Continue For
+            vistos.Add(f)
+            If pasos.Count > 0 AndAlso pasos.Peek().Item1 Is f.GetType() Then
+                pasos.Dequeue().Item2.Invoke(f)
+            Else
+                Dim textos = f.Controls.Cast(Of Control).Where(Function(c) TypeOf c Is Label).Select(Function(c) c.Text)
+                Inesperados.Add(f.GetType().Name & ": " & String.Join(" | ", textos))
+                f.DialogResult = DialogResult.Cancel
+            End If
+            Return
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        reloj.Dispose()
+    End Sub
+
+End Class
+
+Friend Module Entorno
+
+    ''' <summary>Empties the program's data folder, so each test starts from no collection.</summary>
+    Sub BorrarDatos()
+        If Directory.Exists(Sistema.d_datos) Then Directory.Delete(Sistema.d_datos, True)
+        Sistema.crearDirs()
+    End Sub
+
+    ''' <summary>Writes a blank PNG at path (backslashes allowed) and returns the path.</summary>
+    Function Imagen(ByVal ruta As String) As String
+        Directory.CreateDirectory(Path.GetDirectoryName(ruta.Replace("\", "/")))
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(ruta.Replace("\", "/"), Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return ruta
+    End Function
+
+    ''' <summary>A shell script standing for a game: it logs its arguments to log.</summary>
+    Function Juego(ByVal ruta As String, ByVal log As String) As String
+        Directory.CreateDirectory(Path.GetDirectoryName(ruta))
+        File.WriteAllText(ruta, "#!/bin/sh" & vbLf & "echo ""[$@]"" >> " & log & vbLf)
+        Process.Start("chmod", "+x " & ruta).WaitForExit()
+        Return ruta
+    End Function
+
+End Module
