@@ -414,7 +414,7 @@ VAMOS_ZOOM:
                 If Not My.Computer.FileSystem.FileExists(directorio_teorico) Then
                     Try
                         crearDirs()
-                        iPreviewND.Image.Save(directorio_teorico, System.Drawing.Imaging.ImageFormat.Png)
+                        iPreviewND.Image.Save(directorio_teorico.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
                     Catch ex_nd As Exception
                     End Try
                 End If

@@ -170,7 +170,7 @@ Partial Public Class main
                         If Not My.Computer.FileSystem.FileExists(ND_DIR_FILE) Then
                             Try
                                 crearDirs()
-                                iPreviewND.Image.Save(ND_DIR_FILE, System.Drawing.Imaging.ImageFormat.Png)
+                                iPreviewND.Image.Save(ND_DIR_FILE.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
                             Catch ex As Exception
                             End Try
                         End If
@@ -362,7 +362,7 @@ Partial Public Class main
                         If Not My.Computer.FileSystem.FileExists(ND_DIR_FILE) Then
                             Try
                                 crearDirs()
-                                iPreviewND.Image.Save(ND_DIR_FILE, System.Drawing.Imaging.ImageFormat.Png)
+                                iPreviewND.Image.Save(ND_DIR_FILE.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
                             Catch ex As Exception
                             End Try
                         End If

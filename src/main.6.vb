@@ -96,7 +96,7 @@ Partial Public Class main
             If My.Computer.FileSystem.FileExists(ruta) = False Then
                 Try
                     Call crearDirs()
-                    Me.iPreviewND.Image.Save(ruta, System.Drawing.Imaging.ImageFormat.Png)
+                    Me.iPreviewND.Image.Save(ruta.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
                 Catch ex As Exception
                     Exit Try
                 End Try
@@ -170,7 +170,7 @@ Partial Public Class main
                     End If
 
                     Me.VisorParrilla.DrawToBitmap(salvar, rectSalvar)
-                    salvar.Save(ruta, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    salvar.Save(ruta.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
 
                     Dim preview As capturas = New capturas
                     preview.preview.Load(ruta.Replace("\", IO.Path.DirectorySeparatorChar))

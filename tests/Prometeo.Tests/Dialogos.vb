@@ -9,6 +9,7 @@ Friend Class Dialogos
     Private ReadOnly pasos As New Queue(Of Tuple(Of Type, Action(Of Form)))
     Private ReadOnly vistos As New HashSet(Of Form)
     Public ReadOnly Inesperados As New List(Of String)
+    Private ultimo As Date = Now
 
     Public Sub New()
         AddHandler reloj.Tick, AddressOf Mirar
@@ -36,11 +37,23 @@ Friend Class Dialogos
     End Sub
 
     Private Sub Mirar(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Visible OrElse Not f.Modal OrElse vistos.Contains(f) Then Continue For
+        Dim modales As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.Modal).ToList()
+        ' A window still open 15 s after the last answer is cancelled, so a test never hangs.
+        If modales.Count > 0 AndAlso Now > ultimo.AddSeconds(15) Then
+            Inesperados.Add("sin respuesta: " & modales.Last().GetType().Name)
+            modales.Last().DialogResult = DialogResult.Cancel
+            ultimo = Now
+        End If
+        For Each f As Form In modales
+            ' A window that a later step waits for is left open until its turn.
+            If vistos.Contains(f) OrElse pasos.Skip(1).Any(Function(p) p.Item1 Is f.GetType()) AndAlso pasos.Peek().Item1 IsNot f.GetType() Then Continue For
             vistos.Add(f)
+            ultimo = Now
             If pasos.Count > 0 AndAlso pasos.Peek().Item1 Is f.GetType() Then
-                pasos.Dequeue().Item2.Invoke(f)
+                ' The answer runs after this tick returns, so the timer keeps ticking for the
+                ' windows that the answer itself opens.
+                Dim accion As Action(Of Form) = pasos.Dequeue().Item2
+                f.BeginInvoke(New MethodInvoker(Sub() accion(f)))
             Else
                 Dim textos = f.Controls.Cast(Of Control).Where(Function(c) TypeOf c Is Label).Select(Function(c) c.Text)
                 Inesperados.Add(f.GetType().Name & ": " & String.Join(" | ", textos))

@@ -1,0 +1,135 @@
+''' <summary>Adding entries through the main window's add path, and editing one from its card.</summary>
+Public Class ColeccionTests
+
+    Private Shared Function Ficha(ByVal generos As String) As Action(Of configGame)
+        Return Sub(c)
+                   c.tGENEROS.Text = generos
+                   c.aceptar()
+               End Sub
+    End Function
+
+    ''' <summary>Runs main.addJuegoPrograma("juego") with the given answers and returns games.ini.</summary>
+    Private Shared Function Anadir(ByVal d As Dialogos, ByVal m As main) As String
+        d.Responder(Of myMsgBox)(Sub(b) b.btn1.PerformClick()) ' sin carátula: continuar
+        d.Responder(Of newGames)(Sub(n) n.btnAceptar.PerformClick())
+        m.addJuegoPrograma("juego")
+        Assert.Empty(d.Inesperados)
+        Return File.ReadAllText(Sistema.f_juegos)
+    End Function
+
+    <Fact>
+    Public Sub UnEnlaceDeSteamEntraEnLaColeccion()
+        BorrarDatos()
+        Sistema.fileDATOS = Sistema.f_juegos
+        Using d As New Dialogos, m As New main
+            m.generarCaratulaND()
+            d.Responder(Of tipoJuego)(Sub(t) t.seleccionarEnlaceSteam())
+            d.Responder(Of newSteamLink)(Sub(s)
+                                             s.tID.Text = "440"
+                                             s.btnAceptar.PerformClick()
+                                         End Sub)
+            Dim ejecutable As String = ""
+            d.Responder(Of configGame)(Sub(c)
+                                           ejecutable = c.tFILE.Text
+                                           c.tNOMBRE.Text = "Team Fortress"
+                                           Ficha("ACCIÓN")(c)
+                                       End Sub)
+            Dim juegos As String = Anadir(d, m)
+            Assert.Equal("steam://rungameid/440", ejecutable)
+            Assert.Contains("·steam://rungameid/440·", juegos)
+            Assert.Equal(1, m.VisorLista.Controls.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeLaBibliotecaDeSteamSeAnadeElJuegoElegido()
+        BorrarDatos()
+        Dim steam As String = Path.Combine(Path.GetTempPath(), "steam-prueba")
+        Juego(steam & "/SteamApps/Common/Alfa/bin/alfa.exe", "/dev/null")
+        Dim beta As String = Juego(steam & "/SteamApps/Common/Beta/beta.exe", "/dev/null")
+        Juego(steam & "/steam.exe", "/dev/null")
+        Sistema.f_steam = steam & "/steam.exe"
+        Sistema.fileDATOS = Sistema.f_juegos
+        Using d As New Dialogos, m As New main
+            m.generarCaratulaND()
+            d.Responder(Of tipoJuego)(Sub(t) t.seleccionarJuegoSteam())
+            d.Responder(Of buscadorJuegosSteam)(Sub(b)
+                                                    b.lista_juegos.SelectedItem = "Alfa"
+                                                    b.lista_juegos.SelectedItem = "Beta"
+                                                    b.btnAceptar.PerformClick()
+                                                End Sub)
+            d.Responder(Of configGame)(Ficha("ROL"))
+            Dim juegos As String = Anadir(d, m)
+            Assert.Contains("·" & beta & "·", juegos)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaColeccionSeVeConSusCaratulasEnListaYEnParrilla()
+        BorrarDatos()
+        Imagen(Sistema.d_caratulas & "caratulas\abc123.png")
+        File.WriteAllText(Sistema.f_juegos, "Portal·/juegos/portal.exe·caratulas\abc123·ACCIÓN" & vbCrLf)
+        Sistema.fileDATOS = Sistema.f_juegos
+        Using m As New main
+            m.modoJuegos.Checked = True
+            m.modoLista.Checked = True
+            m.cargarJuegosProgramas()
+            Dim entrada As elemLista = m.VisorLista.Controls.OfType(Of elemLista).Single()
+            Dim fin As Date = Now.AddSeconds(5)
+            Do While entrada.img.Image Is Nothing AndAlso Now < fin
+                Application.DoEvents()
+            Loop
+            Assert.NotNull(entrada.img.Image)
+
+            m.modoLista.Checked = False
+            m.modoParrilla.Checked = True
+            m.cargarJuegosProgramas()
+            Assert.Equal(1, m.VisorParrilla.Controls.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaFichaAbreConSuCaratulaYLanzaSinParametroNulo()
+        BorrarDatos()
+        Dim log As String = Path.GetTempFileName()
+        Dim exe As String = Juego(Path.Combine(Path.GetTempPath(), "juegos-prueba/Portal/portal.exe"), log)
+        Imagen(Sistema.d_caratulas & "caratulas\abc123.png")
+        File.WriteAllText(Sistema.f_juegos, "Portal·" & exe & "·caratulas\abc123·ACCIÓN" & vbCrLf)
+        Sistema.SET_PARAMETROS("Portal", "NULL")
+        Sistema.fileDATOS = Sistema.f_juegos
+        Dim poster As Drawing.Image = Nothing
+        Using d As New Dialogos, m As New main
+            m.modoJuegos.Checked = True
+            d.Responder(Of viewGame)(Sub(v)
+                                         poster = v.poster.Image
+                                         v.launcher1.Checked = True
+                                         v.accionPlay()
+                                     End Sub)
+            Sistema.SOLICITUD_FICHA = exe
+            m.tcontrol.Enabled = True
+            d.Esperar()
+            m.tcontrol.Enabled = False
+            Assert.Empty(d.Inesperados)
+        End Using
+        Assert.NotNull(poster)
+        Dim fin As Date = Now.AddSeconds(5)
+        Do While File.ReadAllText(log) = "" AndAlso Now < fin
+            Threading.Thread.Sleep(50)
+        Loop
+        Assert.Equal("[]", File.ReadAllText(log).Trim())
+    End Sub
+
+    <Fact>
+    Public Sub EditarUnaEntradaTraeSusGenerosYConservaSuCaratula()
+        BorrarDatos()
+        File.WriteAllText(Sistema.f_juegos, "Portal·/juegos/portal.exe·caratulas\abc123·ACCIÓN" & vbCrLf)
+        Sistema.fileDATOS = Sistema.f_juegos
+        Using c As New configGame
+            c.cargarFicha("/juegos/otro.exe", "portal")
+            Assert.Equal("ACCIÓN", c.tGENEROS.Text)
+            Sistema.actualizarFICHA("Portal", "/juegos/portal.exe", "/juegos/Portal.exe", Sistema.d_caratulas & "caratulas\abc123.png", c.tGENEROS.Text, False)
+        End Using
+        Assert.Equal("Portal·/juegos/Portal.exe·caratulas\abc123·ACCIÓN", File.ReadAllLines(Sistema.f_juegos).Single().TrimStart(ChrW(&HFEFF)))
+    End Sub
+
+End Class
