@@ -372,7 +372,6 @@ fin:
         'o actualizado sus datos
         If Not BORRAR_FICHA Then
             'Actualizamos los datos del fichero
-            IMG = IMG.Replace("\", Path.DirectorySeparatorChar)
             IMG = Path.GetFileName(Path.GetDirectoryName(IMG)) & "\" & Path.GetFileNameWithoutExtension(IMG)
             If i = -1 Then
                 'El juego original no estaba en el fichero asi que 

@@ -24,7 +24,7 @@ Public Class elemLista
         Try
             ' The cover loads in the background. A failure thrown here is ignored so the entry
             ' still shows its text.
-            img.LoadAsync(IMAGEN.Replace("\", IO.Path.DirectorySeparatorChar))
+            img.LoadAsync(IMAGEN)
         Catch ex As Exception
         End Try
 

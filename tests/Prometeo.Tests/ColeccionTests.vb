@@ -76,10 +76,10 @@ Public Class ColeccionTests
             m.cargarJuegosProgramas()
             Dim entrada As elemLista = m.VisorLista.Controls.OfType(Of elemLista).Single()
             Dim fin As Date = Now.AddSeconds(5)
-            Do While entrada.img.Image Is Nothing AndAlso Now < fin
+            Do While entrada.img.Image.Width <> 4 AndAlso Now < fin
                 Application.DoEvents()
             Loop
-            Assert.NotNull(entrada.img.Image)
+            Assert.Equal(4, entrada.img.Image.Width)
 
             m.modoLista.Checked = False
             m.modoParrilla.Checked = True
