@@ -71,9 +71,10 @@ End Class
 
 Friend Module Entorno
 
-    ''' <summary>Empties the program's data folder, so each test starts from no collection.</summary>
+    ''' <summary>Empties the program's data and cover folders, so each test starts from no collection.</summary>
     Sub BorrarDatos()
         If Directory.Exists(Sistema.d_datos) Then Directory.Delete(Sistema.d_datos, True)
+        If Directory.Exists(Sistema.d_caratulas) Then Directory.Delete(Sistema.d_caratulas, True)
         Sistema.crearDirs()
     End Sub
 
