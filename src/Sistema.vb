@@ -366,7 +366,7 @@ fin:
         End Try
 
         'Buscando la posición del elemento en la lista
-        Dim i As Integer = FICHEROS.Cast(Of String).ToList.FindIndex(Function(f) f.ToLower = F_OLD.ToLower)
+        Dim i As Integer = FICHEROS.Cast(Of String).ToList.FindIndex(Function(f) String.Equals(f, F_OLD, StringComparison.OrdinalIgnoreCase))
 
         'Eliminando de la lista el juego que queremos borrar 
         'o actualizado sus datos

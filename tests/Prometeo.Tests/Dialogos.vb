@@ -21,12 +21,6 @@ Friend Class Dialogos
         Return Me
     End Function
 
-    Public ReadOnly Property Pendientes As Integer
-        Get
-            Return pasos.Count
-        End Get
-    End Property
-
     ''' <summary>Pumps messages until every step has been taken or the time runs out.</summary>
     Public Sub Esperar(Optional ByVal segundos As Integer = 20)
         Dim fin As Date = Now.AddSeconds(segundos)
@@ -86,6 +80,12 @@ Friend Module Entorno
         End Using
         Return ruta
     End Function
+
+    ''' <summary>A left click on control at (x, y), as the user's click reaches its handlers.</summary>
+    Sub Clic(ByVal control As Control, ByVal x As Integer, ByVal y As Integer)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
+        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
 
     ''' <summary>A shell script standing for a game: it logs its arguments to log.</summary>
     Function Juego(ByVal ruta As String, ByVal log As String) As String

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The statistics window's pie chart, and the shell shortcuts of the advanced options.</summary>
 Public Class EstadisticasTests
 
@@ -18,8 +16,7 @@ Public Class EstadisticasTests
 
             ' Just right of the pie's centre lies the start of the first slice.
             Dim centro As New Drawing.Point(grafico.ClientSize.Width \ 2, CInt((grafico.ClientSize.Height - grafico.Thickness * Math.Cos(grafico.Inclination)) / 2))
-            Dim clic As New MouseEventArgs(MouseButtons.Left, 1, centro.X + 10, centro.Y + 2, 0)
-            GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grafico, {clic})
+            Clic(grafico, centro.X + 10, centro.Y + 2)
             Assert.Equal("/juegos/portal.exe", Sistema.SOLICITUD_FICHA)
         End Using
         Sistema.SOLICITUD_FICHA = ""

@@ -19,8 +19,7 @@ Public Class FreeGamesTests
                                         ampliada = g.imagenCargada.Image
                                         g.cerrar()
                                     End Sub)
-            Dim clic As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
-            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(miniaturas(0), {clic})
+            Clic(miniaturas(0), 5, 5)
             Assert.Empty(d.Inesperados)
             Assert.NotNull(ampliada)
         End Using
