@@ -248,8 +248,12 @@ Partial Public Class main
             End Try
         End If
     End Sub
+    ' Mono raises Load again each time ShowInTaskbar changes on a shown form (ocultar, mostrar...):
+    ' the start-up runs only the first time.
+    Private cargado As Boolean = False
     Private Sub main_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-
+        If cargado Then Exit Sub
+        cargado = True
 
         navHide()
 
@@ -270,7 +274,8 @@ Partial Public Class main
         cargarCfg()
         goGRAFICO.inicializar_piechart()
         generarCaratulaND()
-
+        ' Mono shows a form hidden in its Load once Load returns, and Opacity 0 doesn't hide it there.
+        If OCULTO Then BeginInvoke(New MethodInvoker(AddressOf Hide))
     End Sub
 
     Public Sub cargaInicial()

@@ -26,6 +26,25 @@ Public Class ArranqueTests
     End Sub
 
     <Fact>
+    Public Sub OcultarLaVentanaNoRepiteElArranque()
+        BorrarDatos()
+        Using d As New Dialogos, m As New main
+            d.Responder(Of myDownloadDialog)(Sub(w) w.DialogResult = DialogResult.Cancel)
+            d.Responder(Of avisoLic)(Sub(a) a.volver())
+            d.Responder(Of ningunjuego)(Sub(n) n.DialogResult = DialogResult.OK)
+            m.Show()
+            d.Esperar()
+            m.ocultar()
+            Dim fin As Date = Now.AddSeconds(2)
+            Do While Now < fin
+                Application.DoEvents()
+            Loop
+            Assert.Empty(d.Inesperados)
+            Assert.False(m.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SinRegistrarNoSeAnadenMasDeCincoElementos()
         Sistema.fileDATOS = Sistema.f_juegos
         Using m As New main
