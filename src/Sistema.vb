@@ -225,9 +225,18 @@ Public Class Sistema
     End Sub
     Public Shared Sub ComprarLicencia()
         If My.Computer.Network.IsAvailable Then
-            Process.Start(webCompraLicencia)
+            abrirRuta(webCompraLicencia)
         Else
             mybox(2, idioma.traducir("NO CONECTADO", False), idioma.traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
+        End If
+    End Sub
+    'ABRE UNA DIRECCIÓN, CARPETA O ARCHIVO CON EL PROGRAMA DEL SISTEMA (xdg-open EN UNIX)
+    Public Shared Sub abrirRuta(ByVal ruta As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            If Not ruta.Contains("://") Then ruta = ruta.Replace("\", "/")
+            Process.Start("xdg-open", """" & ruta & """")
+        Else
+            Process.Start(ruta)
         End If
     End Sub
     Public Shared Function conectado() As Boolean
@@ -1301,7 +1310,7 @@ fin:
                 streamUPV.Close()
                 If version > VERSION_ACTUAL Then
                     If mybox(4, "NUEVA VERSIÓN", "Hay una nueva versión disponible" & vbCr & vbCr & "¿Quieres descargarla?") Then
-                        Process.Start("http://www.lanrofen.example/programas/prometeo/")
+                        abrirRuta("http://www.lanrofen.example/programas/prometeo/")
                     End If
                 ElseIf version = 1.2 Then
                     If avisar Then mybox(1, "AVISO", "No hay nuevas versiones.")

@@ -67,7 +67,7 @@ Public Class creditos
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.Click
-        System.Diagnostics.Process.Start("http://www.northwindstudio.example")
+        abrirRuta("http://www.northwindstudio.example")
     End Sub
 
     Private Sub Label1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.MouseHover

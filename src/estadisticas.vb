@@ -567,7 +567,7 @@ Public Class estadisticas
                     ' saving. A failed save goes to criticalError instead.
                     If My.Computer.FileSystem.FileExists(SaveFileDialog1.FileName) Then
                         If mybox(4, idioma.traducir("AVISO", False), idioma.traducir("¿Deseas cargar el directorio de exportación?", False)) Then
-                            System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName))
+                            abrirRuta(System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName))
                         End If
                     End If
                 Catch ex As Exception

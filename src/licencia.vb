@@ -80,7 +80,7 @@ Public Class licencia
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.Click
-        System.Diagnostics.Process.Start("http://www.example-studio.example")
+        abrirRuta("http://www.example-studio.example")
     End Sub
 
     Private Sub Label1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.MouseHover

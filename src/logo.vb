@@ -198,7 +198,7 @@ Public Class logo
     #Region "Controles del formulario"
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
-        Process.Start("http://www.productora.example")
+        abrirRuta("http://www.productora.example")
     End Sub
 
     Private Sub Label1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.MouseHover

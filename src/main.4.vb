@@ -220,7 +220,7 @@ VAMOS_ZOOM:
     End Sub
     Public Sub WebOficial()
         If conectado() Then
-            System.Diagnostics.Process.Start("http://www.studio.example/")
+            abrirRuta("http://www.studio.example/")
         Else
             mybox(2, traducir("NO CONECTADO", False), traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
         End If

@@ -111,7 +111,7 @@ Partial Public Class main
     Private Sub VerImágenesExportadasToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VerImágenesExportadasToolStripMenuItem.Click
         Try
             Call crearDirs()
-            Process.Start(d_galerias)
+            abrirRuta(d_galerias)
         Catch ex As Exception
             Call criticalError()
         End Try
@@ -177,9 +177,9 @@ Partial Public Class main
                     preview.preview.SizeMode = PictureBoxSizeMode.Zoom
                     If preview.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         If preview.opc1.Checked = True Then
-                            System.Diagnostics.Process.Start(ruta)
+                            abrirRuta(ruta)
                         Else
-                            System.Diagnostics.Process.Start(d_galerias)
+                            abrirRuta(d_galerias)
                         End If
                     Else
                         ' If the preview is cancelled, the exported image is discarded. A failed

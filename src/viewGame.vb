@@ -80,7 +80,7 @@ Public Class viewGame
             Try
                 If FILE_TO_PLAY.ToLower.StartsWith("steam://") Then
                     'Ejecutar Steam
-                    Process.Start(FILE_TO_PLAY)
+                    abrirRuta(FILE_TO_PLAY)
                 Else
                     ' Only local files store the launch mode and join the recent list, and both
                     ' happen before the start, even if it fails.

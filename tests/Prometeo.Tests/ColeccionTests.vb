@@ -120,6 +120,26 @@ Public Class ColeccionTests
     End Sub
 
     <Fact>
+    Public Sub UnEnlaceDeSteamSeLanzaConElProgramaDelSistema()
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "xdg-prueba")
+        Dim log As String = Path.Combine(carpeta, "log")
+        Juego(carpeta & "/xdg-open", log)
+        File.WriteAllText(log, "")
+        Environment.SetEnvironmentVariable("PATH", carpeta & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Using d As New Dialogos, v As New viewGame
+            v.FILE_TO_PLAY = "steam://rungameid/440"
+            v.accionPlay()
+            Assert.Empty(d.Inesperados)
+            Assert.Equal(DialogResult.OK, v.DialogResult)
+        End Using
+        Dim fin As Date = Now.AddSeconds(5)
+        Do While File.ReadAllText(log) = "" AndAlso Now < fin
+            Threading.Thread.Sleep(50)
+        Loop
+        Assert.Equal("[steam://rungameid/440]", File.ReadAllText(log).Trim())
+    End Sub
+
+    <Fact>
     Public Sub EditarUnaEntradaTraeSusGenerosYConservaSuCaratula()
         BorrarDatos()
         File.WriteAllText(Sistema.f_juegos, "Portal·/juegos/portal.exe·caratulas\abc123·ACCIÓN" & vbCrLf)
