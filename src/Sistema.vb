@@ -856,7 +856,7 @@ fin:
                                 Dim sonDirec As String = sonImg(0)
                                 Dim sonName As String = sonImg(1)
                                 Dim demE As String = d_caratulas & sonDirec & "\" & sonName & ".png"
-                                arrayImgsVerificadas.Add(demE)
+                                arrayImgsVerificadas.Add(demE.Replace("\", IO.Path.DirectorySeparatorChar))
                             Loop
                             copiarPrograma.Close()
                         Catch ex As Exception
@@ -884,7 +884,7 @@ fin:
                                 Dim sonDirec As String = sonImg(0)
                                 Dim sonName As String = sonImg(1)
                                 Dim demE As String = d_caratulas & sonDirec & "\" & sonName & ".png"
-                                arraytodosJuegos.Add(demE)
+                                arraytodosJuegos.Add(demE.Replace("\", IO.Path.DirectorySeparatorChar))
                             Loop
                             copiarPrograma.Close()
                         Catch ex As Exception

@@ -192,7 +192,7 @@ Public Class backupsRest
             Dim d_backup As String = d_backups & backupsDisponibles.Text & "\"
             Dim f_datos As String = d_backup & "data\"
             Dim f_images As String = d_backup & "images\"
-            ' Each line of these files counts as one stored entry. A missing or unreadable file
+            ' Each non-empty line of these files counts as one stored entry. A missing or unreadable file
             ' counts as zero.
             Dim ini0 As String = f_datos & "games.ini"
             Dim ini1 As String = f_datos & "programs.ini"
@@ -213,8 +213,8 @@ Public Class backupsRest
             Catch ex As Exception
                 dprogs.Text = ""
             End Try
-            contJ.Text = traducir("Juegos almacenados:", False) & dgames.Lines.Length
-            contP.Text = traducir("Programas almacenados:", False) & dprogs.Lines.Length
+            contJ.Text = traducir("Juegos almacenados:", False) & dgames.Lines.Count(Function(l) l <> "")
+            contP.Text = traducir("Programas almacenados:", False) & dprogs.Lines.Count(Function(l) l <> "")
             tam.Text = traducir("Tamaño de la selección: ", False) & getSize(d_backup)
         Catch ex As Exception
             contJ.Text = traducir("Juegos almacenados:", False) & " " & "0"

@@ -104,9 +104,8 @@ Public Class buscadorJuegosSteam
         SELECCIONADO = ""
         Try
             Dim path_mdir As String = IO.Path.GetDirectoryName(Sistema.f_steam) & "\SteamApps\Common\"
-            ' The path is rebuilt from the listed text, so it resolves only when that text matches
-            ' the folder name.
-            path_mdir = path_mdir & lista_juegos.Items(lista_juegos.SelectedIndex).ToString & "\"
+            ' The listed text is a folder's normalised name: the path takes that folder.
+            path_mdir = New DirectoryInfo(path_mdir).GetDirectories().First(Function(d) Sistema.normalizar(d.Name) = lista_juegos.Items(lista_juegos.SelectedIndex).ToString).FullName & "\"
             Dim files As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
             files = My.Computer.FileSystem.GetFiles(path_mdir, FileIO.SearchOption.SearchAllSubDirectories, "*.exe")
             For Each archivo As String In files

@@ -191,6 +191,7 @@ Partial Public Class main
                         win.tFILE.Text = file
                         win.cargarListaGeneros()
                         win.tGENEROS.Text = generos
+                        win.PARAMETROS_ACTUAL = GET_PARAMETROS(win.tNOMBRE.Text)
                         ' OK and Abort both rewrite the entry and reload the collection, and
                         ' differ only in the last argument to actualizarFICHA. Any other result
                         ' leaves the data file untouched. The path read from the file is passed as

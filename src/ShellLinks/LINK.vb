@@ -9,7 +9,7 @@ Namespace ShellLinks
     Public Class LINK
 
         Public Shared Function Exists(ByVal DirectoryPath As String, ByVal LinkPathName As String) As Boolean
-
+            If Not Directory.Exists(DirectoryPath) Then Return False
             Dim dir As New DirectoryInfo(DirectoryPath)
             Dim fileLink As New FileInfo(LinkPathName)
             ' Only the file name of LinkPathName is kept, and ".lnk" is always appended. For
@@ -46,7 +46,7 @@ Namespace ShellLinks
         ''' is nothing to do, and any exception goes to criticalError.
         ''' </summary>
         Public Shared Sub realUpdate(ByVal DirectoryPath As String, ByVal TargetPathName As String, ByVal LinkPathName As String, ByVal Create As Boolean, ByVal argumentos As String)
-
+            If Not Directory.Exists(DirectoryPath) Then Exit Sub
             Dim dir As New DirectoryInfo(DirectoryPath)
             Dim fileLink As New FileInfo(LinkPathName)
 

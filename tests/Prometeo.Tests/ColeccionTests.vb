@@ -42,11 +42,23 @@ Public Class ColeccionTests
     End Sub
 
     <Fact>
+    Public Sub UnEnlaceDeSteamSinIdentificadorNoSeAcepta()
+        Using d As New Dialogos, s As New newSteamLink
+            d.Responder(Of myMsgBox)(Sub(b) b.DialogResult = DialogResult.OK)
+            s.Show()
+            s.btnAceptar.PerformClick()
+            d.Esperar(3)
+            Assert.Empty(d.Inesperados)
+            Assert.Equal(DialogResult.None, s.DialogResult)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DeLaBibliotecaDeSteamSeAnadeElJuegoElegido()
         BorrarDatos()
         Dim steam As String = Path.Combine(Path.GetTempPath(), "steam-prueba")
         Juego(steam & "/SteamApps/Common/Alfa/bin/alfa.exe", "/dev/null")
-        Dim beta As String = Juego(steam & "/SteamApps/Common/Beta/beta.exe", "/dev/null")
+        Dim beta As String = Juego(steam & "/SteamApps/Common/Half-Life 2/hl2.exe", "/dev/null")
         Juego(steam & "/steam.exe", "/dev/null")
         Sistema.f_steam = steam & "/steam.exe"
         Sistema.fileDATOS = Sistema.f_juegos
@@ -55,7 +67,7 @@ Public Class ColeccionTests
             d.Responder(Of tipoJuego)(Sub(t) t.seleccionarJuegoSteam())
             d.Responder(Of buscadorJuegosSteam)(Sub(b)
                                                     b.lista_juegos.SelectedItem = "Alfa"
-                                                    b.lista_juegos.SelectedItem = "Beta"
+                                                    b.lista_juegos.SelectedItem = "Half-life 2"
                                                     b.btnAceptar.PerformClick()
                                                 End Sub)
             d.Responder(Of configGame)(Ficha("ROL"))
@@ -137,6 +149,24 @@ Public Class ColeccionTests
             Threading.Thread.Sleep(50)
         Loop
         Assert.Equal("[steam://rungameid/440]", File.ReadAllText(log).Trim())
+    End Sub
+
+    <Fact>
+    Public Sub EditarUnaEntradaConservaSusParametros()
+        BorrarDatos()
+        Dim exe As String = Juego(Path.Combine(Path.GetTempPath(), "juegos-prueba/Portal/portal.exe"), "/dev/null")
+        File.WriteAllText(Sistema.f_juegos, "Portal·" & exe & "·caratulas\abc123·ACCIÓN" & vbCrLf)
+        Sistema.SET_PARAMETROS("Portal", "-fullscreen")
+        Sistema.fileDATOS = Sistema.f_juegos
+        Using d As New Dialogos, m As New main
+            d.Responder(Of configGame)(Sub(c) c.aceptar())
+            Sistema.SOLICITUD_CONFIGURAR = exe
+            m.tcontrol.Enabled = True
+            d.Esperar()
+            m.tcontrol.Enabled = False
+            Assert.Empty(d.Inesperados)
+        End Using
+        Assert.Equal("-fullscreen", Sistema.GET_PARAMETROS("Portal"))
     End Sub
 
     <Fact>

@@ -35,4 +35,11 @@ Public Class EstadisticasTests
         Assert.False(File.Exists(acceso))
     End Sub
 
+    <Fact>
+    Public Sub LosAccesosDirectosSeVerificanAunqueFalteUnaCarpeta()
+        Assert.Equal("", Environment.GetFolderPath(Environment.SpecialFolder.Startup))
+        Assert.True(Sistema.shortcuts_Verificar(False, False, False))
+        ShellLinks.LINK.Update(Environment.SpecialFolder.Startup, "/programas/Prometeo.exe", "Prometeo", True, "-win")
+    End Sub
+
 End Class
