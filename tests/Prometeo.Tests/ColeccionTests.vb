@@ -124,11 +124,7 @@ Public Class ColeccionTests
             Assert.Empty(d.Inesperados)
         End Using
         Assert.NotNull(poster)
-        Dim fin As Date = Now.AddSeconds(5)
-        Do While File.ReadAllText(log) = "" AndAlso Now < fin
-            Threading.Thread.Sleep(50)
-        Loop
-        Assert.Equal("[]", File.ReadAllText(log).Trim())
+        Assert.Equal("[]", Registro(log))
     End Sub
 
     <Fact>
@@ -144,11 +140,7 @@ Public Class ColeccionTests
             Assert.Empty(d.Inesperados)
             Assert.Equal(DialogResult.OK, v.DialogResult)
         End Using
-        Dim fin As Date = Now.AddSeconds(5)
-        Do While File.ReadAllText(log) = "" AndAlso Now < fin
-            Threading.Thread.Sleep(50)
-        Loop
-        Assert.Equal("[steam://rungameid/440]", File.ReadAllText(log).Trim())
+        Assert.Equal("[steam://rungameid/440]", Registro(log))
     End Sub
 
     <Fact>

@@ -81,6 +81,15 @@ Friend Module Entorno
         Return ruta
     End Function
 
+    ''' <summary>What the script made by Juego logged, once it has written (5 s at most).</summary>
+    Function Registro(ByVal log As String) As String
+        Dim fin As Date = Now.AddSeconds(5)
+        Do While File.ReadAllText(log) = "" AndAlso Now < fin
+            Threading.Thread.Sleep(50)
+        Loop
+        Return File.ReadAllText(log).Trim()
+    End Function
+
     ''' <summary>A left click on control at (x, y), as the user's click reaches its handlers.</summary>
     Sub Clic(ByVal control As Control, ByVal x As Integer, ByVal y As Integer)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
