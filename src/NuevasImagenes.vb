@@ -105,6 +105,10 @@ Public Class NuevasImagenes
             Else
                 novedades.Text = idioma.traducir("No hay novedades", False)
             End If
+            Try
+                My.Computer.FileSystem.DeleteFile(file)
+            Catch ex As Exception
+            End Try
             
         Else
             novedades.Text = idioma.traducir("NO CONECTADO", False)
