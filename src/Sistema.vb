@@ -981,7 +981,7 @@ fin:
         Catch ex As Exception
         End Try
 
-        If Not utf8_BOM.Text.ToLower.Contains(titulo) Then
+        If Not contieneLinea(utf8_BOM, titulo) Then
             If utf8_BOM.Text = "" Then
                 utf8_BOM.Text = titulo
             Else
@@ -1011,9 +1011,15 @@ fin:
             copiarJuego.Close()
         Catch ex As Exception
         End Try
-        If utf8_BOM.Text.ToLower.Contains(titulo) Then
+        If contieneLinea(utf8_BOM, titulo) Then
             Return True
         End If
+        Return False
+    End Function
+    Private Shared Function contieneLinea(ByVal texto As RichTextBox, ByVal titulo As String) As Boolean
+        For Each linea As String In texto.Lines
+            If linea.ToLower = titulo Then Return True
+        Next
         Return False
     End Function
     Public Shared Function guardarOpcionesLanzamiento(ByVal elemento As String, ByVal tipo As Integer) As Boolean
@@ -1206,10 +1212,10 @@ fin:
         Try
             Dim copiarPrograma As New IO.StreamReader(f_parameters, System.Text.Encoding.Default, True)
             Do Until copiarPrograma.EndOfStream
-                Dim strActual() As String = copiarPrograma.ReadLine.ToLower.Split("=")
+                Dim strActual() As String = copiarPrograma.ReadLine.Split(New Char() {"="c}, 2)
                 NOMBRE = NOMBRE.ToLower
                 If strActual.Length = 2 Then
-                    If strActual(0) = NOMBRE Then
+                    If strActual(0).ToLower = NOMBRE Then
                         devolver = strActual(1)
                         Exit Do
                     End If
@@ -1229,7 +1235,7 @@ fin:
         Try
             Dim copiarPrograma As New IO.StreamReader(f_parameters, System.Text.Encoding.Default, True)
             Do Until copiarPrograma.EndOfStream
-                Dim strActual() As String = copiarPrograma.ReadLine.Split("=")
+                Dim strActual() As String = copiarPrograma.ReadLine.Split(New Char() {"="c}, 2)
                 If strActual.Length = 2 Then
                     listaNames.Add(strActual(0))
                     listaParams.Add(strActual(1))
@@ -1246,7 +1252,7 @@ fin:
                 Try
                     Dim strActual As String = NOMBRE.ToLower
                     Dim nAct As String = listaNames(i).ToString.ToLower
-                    Dim pAct As String = listaParams(i).ToString.ToLower
+                    Dim pAct As String = listaParams(i).ToString
                     If strActual = nAct Then
                         If PARAMETROS <> "" Then
                             guardarPrograma.WriteLine(NOMBRE & "=" & PARAMETROS)
