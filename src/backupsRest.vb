@@ -180,10 +180,11 @@ Public Class backupsRest
         If (backupsDisponibles.SelectedIndex = -1) Then
             contJ.Text = traducir("Juegos almacenados:", False) & " " & "0"
             contP.Text = traducir("Programas almacenados:", False) & " " & "0"
+            tam.Text = traducir("Tamaño de la selección:", False) & " " & "0 KB"
         Else
             pdetalles.Visible = True
         End If
-        If (pdetalles.Visible = True) Then
+        If (pdetalles.Visible = True And backupsDisponibles.SelectedIndex <> -1) Then
             cargarDetalles()
         End If
     End Sub
