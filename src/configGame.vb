@@ -309,7 +309,7 @@ Public Class configGame
                 actualizarImagen()
             End If
         Catch ex As Exception
-
+            mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar una imagen valida."))
         End Try
     End Sub
 
@@ -336,46 +336,47 @@ Public Class configGame
             Try
                 Dim linea As String = ""
                 Dim datosgame() As String
-                Dim sr As New System.IO.StreamReader(fileDATOS, System.Text.Encoding.Default, True)
-                Dim ND, FA, NA, ruta1, ruta2 As String
-                Dim generos As String
-                While Not sr.EndOfStream
-                    Application.DoEvents()
-                    System.Threading.Thread.Sleep(1)
-                    linea = sr.ReadLine
-                    datosgame = linea.Split("·") '0=NOMBRE 1=FILE 2=IMAGEN 3=GENEROS 
-                    ND = datosgame(0)
-                    FA = datosgame(1)
-                    NA = datosgame(2)
-                    generos = datosgame(3)
-                    NA = d_caratulas + NA + ".png"
-                    If ND.ToLower = N.ToLower Then
-                        tFILE.Text = FA
-                        tNOMBRE.Text = normalizar(ND)
-                        cambiarDirs()
-                        ruta1 = NA
-                        ruta2 = d_posibles + NA + ".png"
-                        If My.Computer.FileSystem.FileExists(ruta1) Then
-                            tIMAGEN.Text = ruta1
-                        ElseIf My.Computer.FileSystem.FileExists(ruta2) Then
-                            Try
-                                My.Computer.FileSystem.CopyFile(ruta2, ruta1, True)
-                                tIMAGEN.Text = ruta2
-                            Catch ex As Exception
+                Using sr As New System.IO.StreamReader(fileDATOS, System.Text.Encoding.Default, True)
+                    Dim ND, FA, NA, ruta1, ruta2 As String
+                    Dim generos As String
+                    While Not sr.EndOfStream
+                        Application.DoEvents()
+                        System.Threading.Thread.Sleep(1)
+                        linea = sr.ReadLine
+                        datosgame = linea.Split("·") '0=NOMBRE 1=FILE 2=IMAGEN 3=GENEROS 
+                        ND = datosgame(0)
+                        FA = datosgame(1)
+                        NA = datosgame(2)
+                        generos = datosgame(3)
+                        NA = d_caratulas + NA + ".png"
+                        If ND.ToLower = N.ToLower Then
+                            tFILE.Text = FA
+                            tNOMBRE.Text = normalizar(ND)
+                            cambiarDirs()
+                            ruta1 = NA
+                            ruta2 = d_posibles + datosgame(2) + ".png"
+                            If My.Computer.FileSystem.FileExists(ruta1) Then
+                                tIMAGEN.Text = ruta1
+                            ElseIf My.Computer.FileSystem.FileExists(ruta2) Then
+                                Try
+                                    My.Computer.FileSystem.CopyFile(ruta2, ruta1, True)
+                                    tIMAGEN.Text = ruta2
+                                Catch ex As Exception
+                                    tIMAGEN.Text = ""
+                                End Try
+                            Else
                                 tIMAGEN.Text = ""
-                            End Try
-                        Else
-                            tIMAGEN.Text = ""
+                            End If
+                            If My.Computer.FileSystem.FileExists(tIMAGEN.Text) Then
+                                previewCaratula.Load(tIMAGEN.Text.Replace("\", IO.Path.DirectorySeparatorChar))
+                            End If
+                            tGENEROS.Text = generos
+                            sr.Close()
+                            Return True
                         End If
-                        If My.Computer.FileSystem.FileExists(tIMAGEN.Text) Then
-                            previewCaratula.Load(tIMAGEN.Text.Replace("\", IO.Path.DirectorySeparatorChar))
-                        End If
-                        tGENEROS.Text = generos
-                        sr.Close()
-                        Return True
-                    End If
-                End While
-                sr.Close()
+                    End While
+                    sr.Close()
+                End Using
                 tFILE.Text = F
                 tNOMBRE.Text = normalizar(N)
                 tIMAGEN.Text = ""
