@@ -130,6 +130,8 @@ Public Class delPanel
                             Dim f3 As String = CType(listaF(j), String)
                             actualizarFICHA(t3, f3, f3, "", "", True)
                             lista_elems.Items.RemoveAt(i)
+                            listaT.RemoveAt(j)
+                            listaF.RemoveAt(j)
                             Exit For
                         End If
 
