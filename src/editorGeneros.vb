@@ -171,7 +171,7 @@ Public Class editorGeneros
 
             ' A name already in the list is skipped without a message. The match is
             ' case-sensitive, but tNOMBRE forces upper case.
-            If Not lista_generos.Items.Contains(tNOMBRE.Text) Then
+            If tNOMBRE.Text.Trim <> "" AndAlso Not lista_generos.Items.Contains(tNOMBRE.Text) Then
                 lista_generos.Items.Add(tNOMBRE.Text)
             End If
 
