@@ -9,10 +9,12 @@ Friend Class email
 
     Public Shared Function enviarCorreo(ByVal asunto As String, ByVal mensaje As String) As String
         enviarCorreo = ""
+        Dim mmsg As MailMessage = Nothing
+        Dim cliente As SmtpClient = Nothing
 
         Try
             'Creamos el mensaje de correo electrónico:
-            Dim mmsg As New MailMessage
+            mmsg = New MailMessage
             mmsg.To.Add(New System.Net.Mail.MailAddress("soporte@correo.example")) 'Dirección a la que enviar el mensaje
             mmsg.From = New System.Net.Mail.MailAddress("soporte@correo.example") 'Dirección que envía el mensaje
             mmsg.SubjectEncoding = System.Text.Encoding.UTF8
@@ -21,7 +23,7 @@ Friend Class email
             mmsg.Body = mensaje
 
             'Creamos la clase para enviar el mensaje:
-            Dim cliente As New SmtpClient
+            cliente = New SmtpClient
 
             'Creamos instancia del ensamblado
             Dim instanciaCliente As System.Reflection.Assembly = System.Reflection.Assembly.LoadFrom(Sistema.f_serverComm)
@@ -30,6 +32,7 @@ Friend Class email
             Dim aReiniciar As Object = instanciaCliente.CreateInstance("PhoenixServerComm.ServerAccess")
 
             'Obtenemos el cliente SMTP
+            cliente.Dispose()
             cliente = aReiniciar.getClienteSmtp
 
             'Enviamos el mensaje. Si falla, seguimos intentándolo 5 veces:
@@ -67,6 +70,9 @@ Friend Class email
             Else
                 enviarCorreo = ex.Message
             End If
+        Finally
+            If cliente IsNot Nothing Then cliente.Dispose()
+            If mmsg IsNot Nothing Then mmsg.Dispose()
         End Try
     End Function
 
