@@ -726,6 +726,9 @@ Public Class estadisticas
         mostrarPanelLateral()
     End Sub
     Public Sub borrarPanelLateral()
+        While Me.plateral.Controls.Count > 0
+            Me.plateral.Controls(0).Dispose()
+        End While
         Me.plateral.Controls.Clear()
         ' After clearing, the panel is hidden by mostrarPanelLateral because it has no entries.
         ESTADO_AMPLIADO = True
