@@ -23,10 +23,10 @@ Public Class informeErrores
 
             ' A byte order mark picks the encoding, otherwise the system ANSI code page is used;
             ' any failure returns False.
-            Dim sr As New IO.StreamReader(f, System.Text.Encoding.Default, True)
-            contenido.Text = ""
-            contenido.Text = sr.ReadToEnd()
-            sr.Close()
+            Using sr As New IO.StreamReader(f, System.Text.Encoding.Default, True)
+                contenido.Text = ""
+                contenido.Text = sr.ReadToEnd()
+            End Using
             Return True
         Catch ex As Exception
         End Try
