@@ -372,8 +372,8 @@ Partial Public Class main
         'DECLARAR OBJ() COMO STRING() , USO ESTA ESTRUCTURA PARA LA VERSION RELEASE Y RED( USO OBJ() ) ASÍ PUEDO GUARDAR DATOS DE TUPLAS DISTINTOS
         'NUNCA, NUNCA CAMBIAR EL CONTENIDO DE LAS LÍNEAS DEL ARCHIVO POR LAS QUE LO USO EN SERVER.. ESTO SE DEBERÍA QUEDAR ASÍ
 
+        Dim oReaderCfg As IO.StreamReader = Nothing
         Try
-            Dim oReaderCfg As IO.StreamReader
             oReaderCfg = New IO.StreamReader(Sistema.f_cfg, System.Text.Encoding.Default, True)
 
             oReaderCfg.ReadLine() '1
@@ -381,6 +381,7 @@ Partial Public Class main
             oReaderCfg.ReadLine() '3
 
             Dim line As String
+            Dim lineOrig As String
             Dim obj() As String
 
             Dim estado_ini As String
@@ -388,7 +389,8 @@ Partial Public Class main
             Dim PASS As String
 
             While Not oReaderCfg.EndOfStream
-                line = oReaderCfg.ReadLine.ToLower
+                lineOrig = oReaderCfg.ReadLine
+                line = lineOrig.ToLower
                 obj = line.Split("=")
                 Select Case obj(0) '1
                     Case "typeview"
@@ -416,9 +418,9 @@ Partial Public Class main
                         End If
 
                     Case "user"
-                        SERVER_USER = obj(1)
+                        SERVER_USER = lineOrig.Substring(lineOrig.IndexOf("=") + 1)
                     Case "pass"
-                        SERVER_PASS = obj(1)
+                        SERVER_PASS = lineOrig.Substring(lineOrig.IndexOf("=") + 1)
                     Case "sizegrid"
                         LAST_ZOOM = CInt(obj(1))
                     Case "steampath"
@@ -454,6 +456,7 @@ Partial Public Class main
             End If
 
         Catch ex As Exception
+            If oReaderCfg IsNot Nothing Then oReaderCfg.Close()
 
             If goCFG.OPC_Shortcut1.Enabled Then
                 goCFG.OPC_Shortcut1.Checked = True
@@ -508,6 +511,8 @@ Partial Public Class main
             oWriteCfg.WriteLine("***************************************************")
             oWriteCfg.WriteLine("SteamPath=" & f_steam)
             oWriteCfg.WriteLine("SizeGrid=" & LAST_ZOOM)
+            oWriteCfg.WriteLine("User=" & SERVER_USER)
+            oWriteCfg.WriteLine("Pass=" & SERVER_PASS)
 
             If modoLista.Checked Then
                 oWriteCfg.WriteLine("TypeView=List")
