@@ -263,6 +263,8 @@ VAMOS_ZOOM:
         modoParrilla.Enabled = False
         lista_generos1.Enabled = False
         MostrarTodo.Enabled = False
+        verGames.Enabled = False
+        verPrograms.Enabled = False
 
         Dim prioridades As New ListBox
         Dim prioridades2 As New ListBox
@@ -309,25 +311,26 @@ VAMOS_ZOOM:
         End If
 
         Try
-            Dim lineasFile As New StreamReader(fileDATOS, System.Text.Encoding.Default, True)
+            Using lineasFile As New StreamReader(fileDATOS, System.Text.Encoding.Default, True)
 
-            Do Until lineasFile.EndOfStream
+                Do Until lineasFile.EndOfStream
 
-                ' Each catalogue line holds four fields split on "·": name, launch target, a
-                ' "folder\name" cover key and comma-separated genres. A line with fewer fields
-                ' throws, which ends the load and keeps the entries already added.
-                Dim linea() As String = lineasFile.ReadLine.Split("·"c)
+                    ' Each catalogue line holds four fields split on "·": name, launch target, a
+                    ' "folder\name" cover key and comma-separated genres. A line with fewer fields
+                    ' ends the reading, and the entries read before it are still shown.
+                    Dim linea() As String = lineasFile.ReadLine.Split("·"c)
+                    If linea.Length < 4 Then Exit Do
 
-                prioridades.Items.Add(linea(0))
+                    prioridades.Items.Add(linea(0))
 
-                tempListGames.Add(linea(0))
-                tempListImages.Add(linea(1))
-                tempListAksIMG.Add(linea(2))
-                tempListExtraFields.Add(linea(3))
+                    tempListGames.Add(linea(0))
+                    tempListImages.Add(linea(1))
+                    tempListAksIMG.Add(linea(2))
+                    tempListExtraFields.Add(linea(3))
 
-            Loop
+                Loop
 
-            lineasFile.Close()
+            End Using
 
             ' Sorting the helper ListBox orders the names alphabetically, for example "Zelda" then
             ' "Doom" is walked as "Doom", "Zelda".
@@ -492,9 +495,9 @@ VAMOS_ZOOM:
 
                             End If
 
+                            busqueda.Items.Add(nombreJuegoVisor.ToUpper)
                         End If
 
-                        busqueda.Items.Add(nombreJuegoVisor.ToUpper)
                     End If
 
 
@@ -595,6 +598,8 @@ final:
         modoParrilla.Enabled = True
         lista_generos1.Enabled = True
         MostrarTodo.Enabled = True
+        verGames.Enabled = True
+        verPrograms.Enabled = True
 
         If modoLista.Checked Then
             VisorLista.Focus()
