@@ -103,30 +103,30 @@ Partial Public Class main
 
                     ' Each line holds name, file path, image and genres separated by "·". A line
                     ' with fewer than four fields throws and ends in the error box below.
-                    Dim r0 As StreamReader = New StreamReader(fileDATOS, System.Text.Encoding.[Default], True)
+                    Using r0 As StreamReader = New StreamReader(fileDATOS, System.Text.Encoding.[Default], True)
 
-                    While Not r0.EndOfStream
-                        Dim linea As String = r0.ReadLine
-                        Dim DATA() As String = linea.Split("·")
+                        While Not r0.EndOfStream
+                            Dim linea As String = r0.ReadLine
+                            Dim DATA() As String = linea.Split("·")
 
-                        nombre = DATA(0)
-                        file = DATA(1)
-                        imagen = DATA(2)
-                        generos = DATA(3)
+                            nombre = DATA(0)
+                            file = DATA(1)
+                            imagen = DATA(2)
+                            generos = DATA(3)
 
-                        arrID.Add(nombre)
-                        arrNOMBRES.Add(file)
-                        arrFILE.Add(imagen)
-                        arrIMAGENES.Add(generos)
+                            arrID.Add(nombre)
+                            arrNOMBRES.Add(file)
+                            arrFILE.Add(imagen)
+                            arrIMAGENES.Add(generos)
 
-                        ' When several lines share the same file path, aID keeps being
-                        ' overwritten, so the last matching line is the one edited.
-                        If (file = ficha) Then aID = i
+                            ' When several lines share the same file path, aID keeps being
+                            ' overwritten, so the last matching line is the one edited.
+                            If (file = ficha) Then aID = i
 
-                        i += 1
-                    End While
+                            i += 1
+                        End While
 
-                    r0.Close()
+                    End Using
 
                     If (aID <> -1) Then
                         nombre = arrID(aID).ToString
@@ -238,39 +238,39 @@ Partial Public Class main
                     Dim file As String = ""
                     Dim img As String = ""
 
-                    Dim r0 As StreamReader = New StreamReader(fileDATOS, System.Text.Encoding.[Default], True)
-                    ' The side panel is cleared before reading. If reading fails, the exception is
-                    ' swallowed and mostrarPanelLateral is skipped.
-                    goGRAFICO.borrarPanelLateral()
+                    Using r0 As StreamReader = New StreamReader(fileDATOS, System.Text.Encoding.[Default], True)
+                        ' The side panel is cleared before reading. If reading fails, the exception is
+                        ' swallowed and mostrarPanelLateral is skipped.
+                        goGRAFICO.borrarPanelLateral()
 
-                    While Not r0.EndOfStream
-                        Dim linea As String = r0.ReadLine
-                        Dim DATA() As String = linea.Split("·")
+                        While Not r0.EndOfStream
+                            Dim linea As String = r0.ReadLine
+                            Dim DATA() As String = linea.Split("·")
 
-                        name = DATA(0)
-                        file = DATA(1)
-                        img = DATA(2)
+                            name = DATA(0)
+                            file = DATA(1)
+                            img = DATA(2)
 
-                        ' Genres are split on "," and compared case-insensitively but without
-                        ' trimming, so " Acción" does not match "acción".
-                        Dim listaGeneros() As String = DATA(3).Split(",")
+                            ' Genres are split on "," and compared case-insensitively but without
+                            ' trimming, so " Acción" does not match "acción".
+                            Dim listaGeneros() As String = DATA(3).Split(",")
 
-                        ' The "##all_genres##" value adds every entry once with its full genre
-                        ' string. Otherwise an entry is added once for each of its genres that
-                        ' matches, passing only that genre.
-                        If (generoToSearch.ToLower = "##all_genres##") Then
-                            goGRAFICO.agregarCtrl(name, file, img, DATA(3), True)
-                        Else
-                            'comparamos cada uno de los generos
-                            For Each genero As String In listaGeneros
-                                If (genero.ToLower = generoToSearch.ToLower) Then
-                                    goGRAFICO.agregarCtrl(name, file, img, genero, True)
-                                End If
-                            Next
-                        End If
-                    End While
+                            ' The "##all_genres##" value adds every entry once with its full genre
+                            ' string. Otherwise an entry is added once for each of its genres that
+                            ' matches, passing only that genre.
+                            If (generoToSearch.ToLower = "##all_genres##") Then
+                                goGRAFICO.agregarCtrl(name, file, img, DATA(3), True)
+                            Else
+                                'comparamos cada uno de los generos
+                                For Each genero As String In listaGeneros
+                                    If (genero.ToLower = generoToSearch.ToLower) Then
+                                        goGRAFICO.agregarCtrl(name, file, img, genero, True)
+                                    End If
+                                Next
+                            End If
+                        End While
 
-                    r0.Close()
+                    End Using
 
                     goGRAFICO.mostrarPanelLateral()
                 Catch ex As Exception
@@ -283,140 +283,141 @@ Partial Public Class main
                 crearDirs()
 
                 Try
-                    Dim w As New viewGame()
-                    Me.ocultarGlobales()
-                    ' When CIBER_ADM_PASS is set, the entry cannot be configured from this dialog.
-                    If (CIBER_ADM_PASS <> "") Then w.btnConfig.Visible = False
-                    ' Monitoring is stopped while the entry is shown and restarted only when the
-                    ' user confirms the launch. Any other result leaves it stopped.
-                    Me.TERMINAR_Monitorizacion()
+                    Using w As New viewGame()
+                        Me.ocultarGlobales()
+                        ' When CIBER_ADM_PASS is set, the entry cannot be configured from this dialog.
+                        If (CIBER_ADM_PASS <> "") Then w.btnConfig.Visible = False
+                        ' Monitoring is stopped while the entry is shown and restarted only when the
+                        ' user confirms the launch. Any other result leaves it stopped.
+                        Me.TERMINAR_Monitorizacion()
 
-                    Dim ENCONTRADO As Boolean = False
-                    Dim nombre As String = ""
-                    Dim file As String = ""
-                    Dim imagen As String = ""
-                    Dim generos As String = ""
+                        Dim ENCONTRADO As Boolean = False
+                        Dim nombre As String = ""
+                        Dim file As String = ""
+                        Dim imagen As String = ""
+                        Dim generos As String = ""
 
-                    Dim fichaJuego As String = SOLICITUD_FICHA
-                    SOLICITUD_FICHA = ""
+                        Dim fichaJuego As String = SOLICITUD_FICHA
+                        SOLICITUD_FICHA = ""
 
-                    Dim W1 As Integer = 0
-                    Dim H1 As Integer = 0
+                        Dim W1 As Integer = 0
+                        Dim H1 As Integer = 0
 
-                    ' Centres the dialog on the size of VisorParrilla, and the Integer assignment
-                    ' rounds the Double result. Example: a grid 800 wide and a dialog 300 wide
-                    ' give 400 - 150 = 250.
-                    W1 = VisorParrilla.Width / 2 - w.Width / 2
-                    H1 = VisorParrilla.Height / 2 - w.Height / 2
+                        ' Centres the dialog on the size of VisorParrilla, and the Integer assignment
+                        ' rounds the Double result. Example: a grid 800 wide and a dialog 300 wide
+                        ' give 400 - 150 = 250.
+                        W1 = VisorParrilla.Width / 2 - w.Width / 2
+                        H1 = VisorParrilla.Height / 2 - w.Height / 2
 
-                    'cambiando dir
-                    If (modoJuegos.Checked) Then fileDATOS = f_juegos Else fileDATOS = f_programas
+                        'cambiando dir
+                        If (modoJuegos.Checked) Then fileDATOS = f_juegos Else fileDATOS = f_programas
 
-                    Dim r0 As StreamReader = New StreamReader(fileDATOS, System.Text.Encoding.[Default], True)
+                        Using r0 As StreamReader = New StreamReader(fileDATOS, System.Text.Encoding.[Default], True)
 
-                    While Not r0.EndOfStream
-                        Dim linea As String = r0.ReadLine
-                        Dim DATA() As String = linea.Split("·")
+                            While Not r0.EndOfStream
+                                Dim linea As String = r0.ReadLine
+                                Dim DATA() As String = linea.Split("·")
 
-                        nombre = DATA(0)
-                        file = DATA(1)
-                        imagen = DATA(2)
-                        generos = DATA(3)
+                                nombre = DATA(0)
+                                file = DATA(1)
+                                imagen = DATA(2)
+                                generos = DATA(3)
 
-                        ' Here the first line whose file path matches wins and reading stops,
-                        ' unlike the configuration request, where the last match is used.
-                        If (file = fichaJuego) Then
-                            ENCONTRADO = True
-                            Exit While
-                        End If
-                    End While
+                                ' Here the first line whose file path matches wins and reading stops,
+                                ' unlike the configuration request, where the last match is used.
+                                If (file = fichaJuego) Then
+                                    ENCONTRADO = True
+                                    Exit While
+                                End If
+                            End While
 
-                    r0.Close()
+                        End Using
 
-                    If (ENCONTRADO) Then
-                        cambiarDirs()
+                        If (ENCONTRADO) Then
+                            cambiarDirs()
 
-                        Dim nIMAGEN As String = ""
+                            Dim nIMAGEN As String = ""
 
-                        Try
-                            Dim ss() As String = imagen.Split("\")
-                            Dim dira As String = ss(0)
-                            Dim archivo As String = ss(1)
-
-                            'caratulas\{%}.png
-                            Dim NEW_DIR As String = d_caratulas + dira + "\" + archivo + ".png"
-                            Dim NEW_DIR_INWEB As String = d_posibles + archivo + ".png"
-
-                            If (My.Computer.FileSystem.FileExists(NEW_DIR)) Then
-                                nIMAGEN = NEW_DIR
-                            ElseIf (My.Computer.FileSystem.FileExists(NEW_DIR_INWEB)) Then
-                                My.Computer.FileSystem.CopyFile(NEW_DIR_INWEB, NEW_DIR, True)
-                                nIMAGEN = NEW_DIR
-                            Else
-                                nIMAGEN = ""
-                            End If
-                        Catch ex As Exception
-                            nIMAGEN = ""
-                        End Try
-
-                        Dim ND_DIR_FILE As String = d_caratulas + "nd.png"
-                        If Not My.Computer.FileSystem.FileExists(ND_DIR_FILE) Then
                             Try
-                                crearDirs()
-                                iPreviewND.Image.Save(ND_DIR_FILE.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
+                                Dim ss() As String = imagen.Split("\")
+                                Dim dira As String = ss(0)
+                                Dim archivo As String = ss(1)
+
+                                'caratulas\{%}.png
+                                Dim NEW_DIR As String = d_caratulas + dira + "\" + archivo + ".png"
+                                Dim NEW_DIR_INWEB As String = d_posibles + archivo + ".png"
+
+                                If (My.Computer.FileSystem.FileExists(NEW_DIR)) Then
+                                    nIMAGEN = NEW_DIR
+                                ElseIf (My.Computer.FileSystem.FileExists(NEW_DIR_INWEB)) Then
+                                    My.Computer.FileSystem.CopyFile(NEW_DIR_INWEB, NEW_DIR, True)
+                                    nIMAGEN = NEW_DIR
+                                Else
+                                    nIMAGEN = ""
+                                End If
                             Catch ex As Exception
+                                nIMAGEN = ""
                             End Try
-                        End If
 
-                        If Not My.Computer.FileSystem.FileExists(nIMAGEN) Then
-                            If My.Computer.FileSystem.FileExists(ND_DIR_FILE) Then nIMAGEN = ND_DIR_FILE
-                        End If
+                            Dim ND_DIR_FILE As String = d_caratulas + "nd.png"
+                            If Not My.Computer.FileSystem.FileExists(ND_DIR_FILE) Then
+                                Try
+                                    crearDirs()
+                                    iPreviewND.Image.Save(ND_DIR_FILE.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
+                                Catch ex As Exception
+                                End Try
+                            End If
 
-                        w.titulo.Text = nombre
+                            If Not My.Computer.FileSystem.FileExists(nIMAGEN) Then
+                                If My.Computer.FileSystem.FileExists(ND_DIR_FILE) Then nIMAGEN = ND_DIR_FILE
+                            End If
 
-                        'tiempo de uso
-                        If goCFG.MONITORIZACION_ACTIVADA.Checked Then
-                            w.tiempoUSO.Visible = True
-                            If My.Computer.FileSystem.FileExists(file) Then
-                                w.tiempoUSO.Text = idioma.traducir("Tiempo de Uso:", False) + vbCr + GET_TIEMPO_DE_JUEGO_STR(file)
+                            w.titulo.Text = nombre
+
+                            'tiempo de uso
+                            If goCFG.MONITORIZACION_ACTIVADA.Checked Then
+                                w.tiempoUSO.Visible = True
+                                If My.Computer.FileSystem.FileExists(file) Then
+                                    w.tiempoUSO.Text = idioma.traducir("Tiempo de Uso:", False) + vbCr + GET_TIEMPO_DE_JUEGO_STR(file)
+                                Else
+                                    w.tiempoUSO.Text = "Tiempo de Uso:" + vbCr + "No disponible."
+                                End If
                             Else
-                                w.tiempoUSO.Text = "Tiempo de Uso:" + vbCr + "No disponible."
+                                w.tiempoUSO.Visible = True
+                                w.tiempoUSO.Text = "Ver estadísticas."
+                            End If
+
+                            w.poster.Load(nIMAGEN.Replace("\", IO.Path.DirectorySeparatorChar))
+
+                            If My.Computer.FileSystem.FileExists(fichaJuego) Or fichaJuego.ToLower.StartsWith("steam://") Then
+                                w.FILE_TO_PLAY = fichaJuego
+                                w.btnPlay.Enabled = True
+                                w.btnPlay.Text = "Ejecutar"
+                            Else
+                                w.FILE_TO_PLAY = fichaJuego
+                                w.btnPlay.Enabled = False
+                                w.btnPlay.Text = "No instalado"
+                            End If
+
+                            w.Location = New System.Drawing.Point(W1, H1)
+
+                            If (w.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+                                ' The marquee runs for 3 counts and asks to hide the window
+                                ' afterwards, which happens only if OCULTAR_AUTOMATICAMENTE is
+                                ' checked.
+                                If (modoJuegos.Checked) Then mostrarMarquesina(3, idioma.traducir("Cargando el juego: ", False) + nombre, True) Else mostrarMarquesina(3, idioma.traducir("Cargando el programa: ", False) + nombre, True)
+                                Me.COMENZAR_Monitorizacion(fichaJuego)
+                            Else
+                                'el usuario desea ver alguna estadística!!
                             End If
                         Else
-                            w.tiempoUSO.Visible = True
-                            w.tiempoUSO.Text = "Ver estadísticas."
+                            If (modoJuegos.Checked) Then
+                                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del juego seleccionado.", False))
+                            Else
+                                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del programa seleccionado.", False))
+                            End If
                         End If
-
-                        w.poster.Load(nIMAGEN.Replace("\", IO.Path.DirectorySeparatorChar))
-
-                        If My.Computer.FileSystem.FileExists(fichaJuego) Or fichaJuego.ToLower.StartsWith("steam://") Then
-                            w.FILE_TO_PLAY = fichaJuego
-                            w.btnPlay.Enabled = True
-                            w.btnPlay.Text = "Ejecutar"
-                        Else
-                            w.FILE_TO_PLAY = fichaJuego
-                            w.btnPlay.Enabled = False
-                            w.btnPlay.Text = "No instalado"
-                        End If
-
-                        w.Location = New System.Drawing.Point(W1, H1)
-
-                        If (w.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-                            ' The marquee runs for 3 counts and asks to hide the window
-                            ' afterwards, which happens only if OCULTAR_AUTOMATICAMENTE is
-                            ' checked.
-                            If (modoJuegos.Checked) Then mostrarMarquesina(3, idioma.traducir("Cargando el juego: ", False) + nombre, True) Else mostrarMarquesina(3, idioma.traducir("Cargando el programa: ", False) + nombre, True)
-                            Me.COMENZAR_Monitorizacion(fichaJuego)
-                        Else
-                            'el usuario desea ver alguna estadística!!
-                        End If
-                    Else
-                        If (modoJuegos.Checked) Then
-                            mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del juego seleccionado.", False))
-                        Else
-                            mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del programa seleccionado.", False))
-                        End If
-                    End If
+                    End Using
 
                 Catch ex As Exception
                     If (modoJuegos.Checked) Then
@@ -566,24 +567,24 @@ Partial Public Class main
 
             Dim d As New delPanel
 
-            Dim r0 As StreamReader = New StreamReader(fileDATOS, System.Text.Encoding.[Default], True)
+            Using r0 As StreamReader = New StreamReader(fileDATOS, System.Text.Encoding.[Default], True)
 
-            While Not r0.EndOfStream
-                Dim linea As String = r0.ReadLine
-                Dim DATA() As String = linea.Split("·")
+                While Not r0.EndOfStream
+                    Dim linea As String = r0.ReadLine
+                    Dim DATA() As String = linea.Split("·")
 
-                Dim nombre As String = DATA(0)
-                Dim file As String = DATA(1)
+                    Dim nombre As String = DATA(0)
+                    Dim file As String = DATA(1)
 
-                ' Only lines with both a name and a path are offered for deletion and counted. A
-                ' line without the "·" separator throws, and the whole listing is abandoned.
-                If nombre <> "" And file <> "" Then
-                    d.add(nombre, file)
-                    i += 1
-                End If
-            End While
+                    ' Only lines with both a name and a path are offered for deletion and counted. A
+                    ' line without the "·" separator throws, and the whole listing is abandoned.
+                    If nombre <> "" And file <> "" Then
+                        d.add(nombre, file)
+                        i += 1
+                    End If
+                End While
 
-            r0.Close()
+            End Using
 
             ' With nothing to list, a notice is shown instead of an empty dialog. The collection
             ' is reloaded only when the dialog returns OK.
