@@ -153,59 +153,60 @@ Partial Public Class main
             ' after the export, even if it failed.
             Me.VisorParrilla.BackColor = COLOR_FONDO_CAPTURA
 
-            Dim salvar As New Bitmap(visor_w, visor_h)
-            Dim rectSalvar As New Rectangle(0, 0, visor_w, visor_h)
+            Using salvar As New Bitmap(visor_w, visor_h)
+                Dim rectSalvar As New Rectangle(0, 0, visor_w, visor_h)
 
-            If Me.modoParrilla.Checked = True Then
-                If Me.VisorParrilla.Controls.Count > 0 Then
+                If Me.modoParrilla.Checked = True Then
+                    If Me.VisorParrilla.Controls.Count > 0 Then
 
-                    Me.VisorParrilla.Visible = False
+                        Me.VisorParrilla.Visible = False
 
-                    If exportarTODO = True Then
-                        'Exportar parrilla entera
-                        Me.VisorParrilla.AutoScroll = False
-                        Me.VisorParrilla.Dock = DockStyle.None
-                        Me.VisorParrilla.Width = visor_w
-                        Me.VisorParrilla.Height = visor_h
-                    End If
-
-                    Me.VisorParrilla.DrawToBitmap(salvar, rectSalvar)
-                    salvar.Save(ruta.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
-
-                    Dim preview As capturas = New capturas
-                    preview.preview.Load(ruta.Replace("\", IO.Path.DirectorySeparatorChar))
-                    preview.preview.SizeMode = PictureBoxSizeMode.Zoom
-                    If preview.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                        If preview.opc1.Checked = True Then
-                            abrirRuta(ruta)
-                        Else
-                            abrirRuta(d_galerias)
+                        If exportarTODO = True Then
+                            'Exportar parrilla entera
+                            Me.VisorParrilla.AutoScroll = False
+                            Me.VisorParrilla.Dock = DockStyle.None
+                            Me.VisorParrilla.Width = visor_w
+                            Me.VisorParrilla.Height = visor_h
                         End If
+
+                        Me.VisorParrilla.DrawToBitmap(salvar, rectSalvar)
+                        salvar.Save(ruta.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
+
+                        Dim preview As capturas = New capturas
+                        preview.preview.Load(ruta.Replace("\", IO.Path.DirectorySeparatorChar))
+                        preview.preview.SizeMode = PictureBoxSizeMode.Zoom
+                        If preview.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                            If preview.opc1.Checked = True Then
+                                abrirRuta(ruta)
+                            Else
+                                abrirRuta(d_galerias)
+                            End If
+                        Else
+                            ' If the preview is cancelled, the exported image is discarded. A failed
+                            ' delete is ignored.
+                            Try
+                                My.Computer.FileSystem.DeleteFile(ruta)
+                            Catch ex As Exception
+
+                            End Try
+
+                        End If
+
+                        Exit Try
                     Else
-                        ' If the preview is cancelled, the exported image is discarded. A failed
-                        ' delete is ignored.
-                        Try
-                            My.Computer.FileSystem.DeleteFile(ruta)
-                        Catch ex As Exception
-
-                        End Try
-
+                        ' With an empty grid nothing is drawn or saved, but the restore block still
+                        ' resets the background colour.
+                        mybox(2, idioma.traducir("AVISO", False), idioma.traducir("No existe ningún elemento en la colección.", False))
                     End If
-
-                    Exit Try
                 Else
-                    ' With an empty grid nothing is drawn or saved, but the restore block still
-                    ' resets the background colour.
-                    mybox(2, idioma.traducir("AVISO", False), idioma.traducir("No existe ningún elemento en la colección.", False))
+                    ' Export always works on the grid, so the view is switched first and the method
+                    ' calls itself. Exit Function skips the restore block below, because the inner
+                    ' call has already restored the grid.
+                    Call Me.btnVerParrilla()
+                    Call GuardarGaleria(exportarTODO)
+                    Exit Function
                 End If
-            Else
-                ' Export always works on the grid, so the view is switched first and the method
-                ' calls itself. Exit Function skips the restore block below, because the inner
-                ' call has already restored the grid.
-                Call Me.btnVerParrilla()
-                Call GuardarGaleria(exportarTODO)
-                Exit Function
-            End If
+            End Using
 
         Catch ex As Exception
             Call criticalError()
@@ -295,17 +296,17 @@ Partial Public Class main
         Me.T_TOTAL_ELEMENTO = 0
         Sistema.crearDirs()
         Try
-            Dim stream As StreamReader = New System.IO.StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
-            Dim registro() As String
-            While (stream.EndOfStream = False)
-                registro = stream.ReadLine.Split("="c)
-                ' Lines have the form id=count. If an id appears more than once, the last line
-                ' wins.
-                If registro(0) = Me.M_ID Then
-                    Me.T_TOTAL_ELEMENTO = CLng(registro(1))
-                End If
-            End While
-            stream.Close()
+            Using stream As StreamReader = New System.IO.StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
+                Dim registro() As String
+                While (stream.EndOfStream = False)
+                    registro = stream.ReadLine.Split("="c)
+                    ' Lines have the form id=count. If an id appears more than once, the last line
+                    ' wins.
+                    If registro(0) = Me.M_ID Then
+                        Me.T_TOTAL_ELEMENTO = CLng(registro(1))
+                    End If
+                End While
+            End Using
         Catch ex As Exception
             ' A missing file, a line without "=" or a value that is not a number makes the stored
             ' total start again from 0.
@@ -325,14 +326,14 @@ Partial Public Class main
             Dim reglas_val As New Collections.ArrayList
 
             Try
-                Dim stream As StreamReader = New System.IO.StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
-                Dim registro() As String
-                While (stream.EndOfStream = False)
-                    registro = stream.ReadLine.Split("="c)
-                    reglas.Add(registro(0))
-                    reglas_val.Add(registro(1))
-                End While
-                stream.Close()
+                Using stream As StreamReader = New System.IO.StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
+                    Dim registro() As String
+                    While (stream.EndOfStream = False)
+                        registro = stream.ReadLine.Split("="c)
+                        reglas.Add(registro(0))
+                        reglas_val.Add(registro(1))
+                    End While
+                End Using
             Catch ex As Exception
             End Try
 
