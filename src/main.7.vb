@@ -557,12 +557,14 @@ Partial Public Class main
 
             While R.EndOfStream = False
                 cfg = R.ReadLine.Split("·")
-                nombre = cfg(0).ToLower
-                ficha = cfg(1)
-                genero = cfg(2)
-                posicion = cfg(3)
-                If nombre = nom Then
-                    Sistema.SOLICITUD_FICHA = ficha : encontrado = True : Exit While
+                If cfg.Length >= 4 Then
+                    nombre = cfg(0).ToLower
+                    ficha = cfg(1)
+                    genero = cfg(2)
+                    posicion = cfg(3)
+                    If nombre = nom Then
+                        Sistema.SOLICITUD_FICHA = ficha : encontrado = True : Exit While
+                    End If
                 End If
             End While
             ' The not-found notice appears only after the whole file has been read without a
