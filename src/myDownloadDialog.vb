@@ -156,6 +156,7 @@ Public Class myDownloadDialog
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BGW.DoWork
         Try
             Dim response As System.Net.HttpWebResponse
+            Dim sSaveFile As FileStream = Nothing
 
             Try
                 Dim webreq As System.Net.HttpWebRequest
@@ -170,6 +171,7 @@ Public Class myDownloadDialog
                 Dim DownloadCompleteInstance As New DownloadCompleteSafe(AddressOf DownloadComplete)
                 Me.Invoke(DownloadCompleteInstance, New Object() {True})
                 Me.DialogResult = Windows.Forms.DialogResult.Cancel
+                Exit Sub
             End Try
 
             Try
@@ -180,7 +182,7 @@ Public Class myDownloadDialog
                 Me.Invoke(actualizarLabelInstance, New Object() {iLength, 0, 0, 0})
 
                 ' FileMode.Create truncates an existing file at this path.
-                Dim sSaveFile As New FileStream(FDESTINO, FileMode.Create)
+                sSaveFile = New FileStream(FDESTINO, FileMode.Create)
 
                 Dim watch As New Stopwatch
                 Dim speed As Double = -1
@@ -199,7 +201,7 @@ Public Class myDownloadDialog
                     iNewSize = iNewSize + iByteSize
                     ' CLng before multiplying avoids Integer overflow past about 21 MB; 409600 of
                     ' 819200 bytes gives 50.
-                    Dim percent As Short = CShort((CLng(iNewSize) * 100) / iLength)
+                    Dim percent As Short = If(iLength > 0, CShort((CLng(iNewSize) * 100) / iLength), CShort(0))
 
                     ' The labels are updated before the end check so the final total is shown.
                     Me.Invoke(actualizarLabelInstance, New Object() {iLength, iNewSize, percent, speed})
@@ -226,6 +228,8 @@ Public Class myDownloadDialog
             Catch ex As Exception
                 ' Any read or write error becomes a cancellation, so the branch below deletes the
                 ' partial file.
+                If sSaveFile IsNot Nothing Then sSaveFile.Close()
+                response.Close()
                 cancelar()
             End Try
 
@@ -242,6 +246,7 @@ Public Class myDownloadDialog
             End If
 
         Catch ex As Exception
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End Try
     End Sub
 
