@@ -11,6 +11,11 @@ Public Class parrilla
     Private posicionInicialCursorY = 0
 
     Public Sub borrarPanel()
+        For i As Integer = Me.Controls.Count - 1 To 0 Step -1
+            Dim c As Control = Me.Controls(i)
+            If TypeOf c Is PictureBox AndAlso CType(c, PictureBox).Image IsNot Nothing Then CType(c, PictureBox).Image.Dispose()
+            c.Dispose()
+        Next
         Me.Controls.Clear()
     End Sub
 
@@ -257,7 +262,7 @@ Public Class parrilla
 
                 MINIATURA.Width = w
                 MINIATURA.Height = h
-                MINIATURA.Location = New Point(5, AbsisasY)
+                MINIATURA.Location = New Point(AbsisasX, AbsisasY)
 
                 conts += 1
                 conts2 += 1
@@ -282,6 +287,7 @@ Public Class parrilla
             If tipo = "galeria" Then
                 Dim gal = New galeria(tab(2))
                 gal.ShowDialog()
+                gal.Dispose()
             Else
                 SOLICITUD_FICHA = tab(2)
             End If
