@@ -105,7 +105,7 @@ Inicio:
 Preguntar:
             Dim myFile As New OpenFileDialog
             myFile.Title = idioma.traducir("Selecciona el archivo ejecutable de Steam:", False)
-            myFile.DefaultExt = "STEAM.exe|*.exe"
+            myFile.Filter = "STEAM.exe|*.exe"
             myFile.FileName = ""
             myFile.Multiselect = False
             myFile.InitialDirectory = "C:\"
