@@ -94,10 +94,9 @@ Public Class viewGame
                     If launcher1.Checked Then
                         Dim proc As New ProcessStartInfo()
                         proc.FileName = FILE_TO_PLAY
-                        proc.RedirectStandardOutput = True
+                        proc.RedirectStandardOutput = False
                         proc.WindowStyle = ProcessWindowStyle.Normal
-                        ' Redirecting standard output requires UseShellExecute to be False, or
-                        ' Process.Start throws.
+                        ' The executable itself is started, not handed to the shell.
                         proc.UseShellExecute = False
                         ' The game's own folder becomes the working directory so relative paths
                         ' inside the game resolve.
@@ -124,7 +123,7 @@ Public Class viewGame
                     Dim TITULO_BAT As String = titulo.Text.Replace("^", "^^").Replace("&", "^&").Replace("|", "^|").Replace("<", "^<").Replace(">", "^>").Replace("%", "%%")
                     Dim FILE_LANZADOR As New IO.StreamWriter(NOMBRE_BAT, False, System.Text.Encoding.Default)
                     FILE_LANZADOR.WriteLine("@echo off")
-                    FILE_LANZADOR.WriteLine("cd """ & IO.Path.GetDirectoryName(FILE_TO_PLAY) & """")
+                    FILE_LANZADOR.WriteLine("cd /d """ & IO.Path.GetDirectoryName(FILE_TO_PLAY) & """")
                     FILE_LANZADOR.WriteLine("echo -------------------------------")
                     FILE_LANZADOR.WriteLine("echo PROMETEO - ADMINISTRADOR DE JUEGOS")
                     FILE_LANZADOR.WriteLine("echo -------------------------------")
