@@ -29,7 +29,6 @@ Public Class ArranqueTests
     Public Sub OcultarLaVentanaNoRepiteElArranque()
         BorrarDatos()
         Using d As New Dialogos, m As New main
-            d.Responder(Of myDownloadDialog)(Sub(w) w.DialogResult = DialogResult.Cancel)
             d.Responder(Of avisoLic)(Sub(a) a.volver())
             d.Responder(Of ningunjuego)(Sub(n) n.DialogResult = DialogResult.OK)
             m.Show()

@@ -80,7 +80,8 @@ Public Class ColeccionTests
     Public Sub LaColeccionSeVeConSusCaratulasEnListaYEnParrilla()
         BorrarDatos()
         Imagen(Sistema.d_caratulas & "caratulas\abc123.png")
-        File.WriteAllText(Sistema.f_juegos, "Portal·/juegos/portal.exe·caratulas\abc123·ACCIÓN" & vbCrLf)
+        ' A short line after an entry ends the reading but leaves the entry shown.
+        File.WriteAllText(Sistema.f_juegos, "Portal·/juegos/portal.exe·caratulas\abc123·ACCIÓN" & vbCrLf & vbCrLf)
         Sistema.fileDATOS = Sistema.f_juegos
         Using m As New main
             m.modoJuegos.Checked = True
@@ -98,6 +99,41 @@ Public Class ColeccionTests
             m.cargarJuegosProgramas()
             Assert.Equal(1, m.VisorParrilla.Controls.Count)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElFiltroDeGeneroMuestraYBuscaSoloSusEntradas()
+        BorrarDatos()
+        Imagen(Sistema.d_caratulas & "caratulas\a.png")
+        Imagen(Sistema.d_caratulas & "caratulas\b.png")
+        File.WriteAllText(Sistema.f_juegos, "Alfa·/juegos/alfa.exe·caratulas\a·ROL" & vbCrLf & "Beta·/juegos/beta.exe·caratulas\b·ACCIÓN" & vbCrLf)
+        Sistema.fileDATOS = Sistema.f_juegos
+        Using m As New main
+            m.modoJuegos.Checked = True
+            m.modoLista.Checked = True
+            m.cargarJuegosProgramas()
+            m.lista_generos1.SelectedItem = "ROL"
+            Assert.Equal(1, m.VisorLista.Controls.Count)
+            Assert.Equal({"ALFA"}, m.busqueda.Items.Cast(Of String).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BorrarEntradasEnBloqueLasQuitaDeLaColeccion()
+        BorrarDatos()
+        File.WriteAllText(Sistema.f_juegos, "Alfa·/juegos/alfa.exe·caratulas\a·ROL" & vbCrLf & "Beta·/juegos/beta.exe·caratulas\b·ROL" & vbCrLf)
+        Using d As New Dialogos, m As New main
+            d.Responder(Of delPanel)(Sub(p)
+                                         p.lista_elems.SetItemChecked(0, True)
+                                         p.lista_elems.SetItemChecked(1, True)
+                                         p.btnAceptar.PerformClick()
+                                     End Sub)
+            d.Responder(Of myMsgBox)(Sub(b) b.DialogResult = DialogResult.OK)
+            d.Responder(Of ningunjuego)(Sub(n) n.DialogResult = DialogResult.OK)
+            m.borrarTodo("games")
+            Assert.Empty(d.Inesperados)
+        End Using
+        Assert.Equal("", File.ReadAllText(Sistema.f_juegos))
     End Sub
 
     <Fact>
@@ -148,7 +184,7 @@ Public Class ColeccionTests
         BorrarDatos()
         Dim exe As String = Juego(Path.Combine(Path.GetTempPath(), "juegos-prueba/Portal/portal.exe"), "/dev/null")
         File.WriteAllText(Sistema.f_juegos, "Portal·" & exe & "·caratulas\abc123·ACCIÓN" & vbCrLf)
-        Sistema.SET_PARAMETROS("Portal", "-fullscreen")
+        Sistema.SET_PARAMETROS("Portal", "-Fullscreen -width=800")
         Sistema.fileDATOS = Sistema.f_juegos
         Using d As New Dialogos, m As New main
             d.Responder(Of configGame)(Sub(c) c.aceptar())
@@ -158,7 +194,7 @@ Public Class ColeccionTests
             m.tcontrol.Enabled = False
             Assert.Empty(d.Inesperados)
         End Using
-        Assert.Equal("-fullscreen", Sistema.GET_PARAMETROS("Portal"))
+        Assert.Equal("-Fullscreen -width=800", Sistema.GET_PARAMETROS("Portal"))
     End Sub
 
     <Fact>

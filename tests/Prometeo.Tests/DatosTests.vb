@@ -43,6 +43,17 @@ Public Class DatosTests
         Assert.True(Sistema.existeSolicitudCaratula("DOOM"))
         Assert.True(Sistema.existeSolicitudCaratula("portal"))
         Assert.False(Sistema.existeSolicitudCaratula("Halo"))
+        Assert.False(Sistema.existeSolicitudCaratula("Port"))
+    End Sub
+
+    <Fact>
+    Public Sub UnaDescargaFallidaNoBorraElFicheroQueHabia()
+        Dim destino As String = Path.GetTempFileName()
+        File.WriteAllText(destino, "lista")
+        Using d As New myDownloadDialog("http://127.0.0.1:9/lista.txt", destino, True, True, True)
+            Assert.Equal(DialogResult.Cancel, d.ShowDialog())
+        End Using
+        Assert.Equal("lista", File.ReadAllText(destino))
     End Sub
 
     <Fact>

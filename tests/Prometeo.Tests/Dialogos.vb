@@ -31,7 +31,8 @@ Friend Class Dialogos
     End Sub
 
     Private Sub Mirar(ByVal sender As Object, ByVal e As EventArgs)
-        Dim modales As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.Modal).ToList()
+        ' A download window closes by itself once its download ends or fails, however fast.
+        Dim modales As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.Modal AndAlso Not TypeOf f Is myDownloadDialog).ToList()
         ' A window still open 15 s after the last answer is cancelled, so a test never hangs.
         If modales.Count > 0 AndAlso Now > ultimo.AddSeconds(15) Then
             Inesperados.Add("sin respuesta: " & modales.Last().GetType().Name)
