@@ -113,7 +113,7 @@ Public Class Sistema
     Public Shared Function getEstilo(ByVal estilo As String) As String
         If Not My.Computer.FileSystem.FileExists(f_serverComm) Then
             If Not Activacion.renovarServerCom() Then
-                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Falta uno de los archivos de ejecución del programa.", False) & vbCr & vbCr & idioma.traducir("Descarga el programa de nuevo para continuar.", False))
+                mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Falta uno de los archivos de ejecución del programa.", False) & vbCr & vbCr & idioma.traducir("Descarga el programa de nuevo para continuar.", False))
                 cerrarPrograma()
                 Return False
             End If
@@ -227,7 +227,7 @@ Public Class Sistema
         If My.Computer.Network.IsAvailable Then
             abrirRuta(webCompraLicencia)
         Else
-            mybox(2, idioma.traducir("NO CONECTADO", False), idioma.traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
+            mybox(Msg.err, idioma.traducir("NO CONECTADO", False), idioma.traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
         End If
     End Sub
     'ABRE UNA DIRECCIÓN, CARPETA O ARCHIVO CON EL PROGRAMA DEL SISTEMA (xdg-open EN UNIX)
@@ -251,7 +251,7 @@ Public Class Sistema
         End If
     End Function
     Public Shared Sub criticalError()
-        mybox(2, idioma.traducir("ERROR", False), _
+        mybox(Msg.err, idioma.traducir("ERROR", False), _
               idioma.traducir("Se ha producido un error al realizar la operación.", False))
     End Sub
     Public Shared Sub MostrarExcepcion(ByVal infoError As String)
@@ -273,7 +273,7 @@ Public Class Sistema
                             MODO_DEVELOPER = "true"
                             Exit Do
                         Else
-                            mybox(2, idioma.traducir("ERROR", False), idioma.traducir("La contraseña introducida es incorrecta.", False))
+                            mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("La contraseña introducida es incorrecta.", False))
                             pb.pass.Text = ""
                         End If
                     Loop
@@ -939,9 +939,9 @@ fin:
                 estadoBackup.Hide()
                 If confirmar Then
                     If copiarImgs Then
-                        mybox(1, idioma.traducir("COPIA CORRECTA", False), idioma.traducir("Copia de seguridad realizada con éxito.", False))
+                        mybox(Msg.information, idioma.traducir("COPIA CORRECTA", False), idioma.traducir("Copia de seguridad realizada con éxito.", False))
                     Else
-                        mybox(2, idioma.traducir("ERROR", False), idioma.traducir("No es posible realizar la copia de seguridad, no se ha encontrado ningún archivo.", False))
+                        mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("No es posible realizar la copia de seguridad, no se ha encontrado ningún archivo.", False))
                     End If
                 End If
                 If Not copiarImgs Then
@@ -961,7 +961,7 @@ fin:
             Catch ex2 As Exception
 
             End Try
-            If confirmar Then mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al realizar la copia de seguridad.", False))
+            If confirmar Then mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al realizar la copia de seguridad.", False))
         End Try
         estadoBackup.Hide()
         Return False
@@ -1319,15 +1319,15 @@ fin:
                         abrirRuta("http://www.lanrofen.example/programas/prometeo/")
                     End If
                 ElseIf version = 1.2 Then
-                    If avisar Then mybox(1, "AVISO", "No hay nuevas versiones.")
+                    If avisar Then mybox(Msg.information, "AVISO", "No hay nuevas versiones.")
                 Else
                     If avisar Then mybox(3, "AVISO", "No hay nuevas versiones.")
                 End If
             Catch ex As Exception
-                If avisar Then mybox(2, "ERROR", "Se ha producido un error al intentar contactar con el servidor oficial.")
+                If avisar Then mybox(Msg.err, "ERROR", "Se ha producido un error al intentar contactar con el servidor oficial.")
             End Try
         Else
-            If avisar Then mybox(2, "ERROR", "No hay conexión a la red.")
+            If avisar Then mybox(Msg.err, "ERROR", "No hay conexión a la red.")
         End If
     End Function
     Public Shared Function shortcuts_Verificar(ByRef desktop As Boolean, ByRef fast As Boolean, ByRef windows As Boolean) As Boolean

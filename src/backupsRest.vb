@@ -80,11 +80,11 @@ Public Class backupsRest
         Dim f_images As String
 
         If (backupsDisponibles.Items.Count = 0) Then
-            mybox(2, traducir("ERROR", False), traducir("No hay ninguna copia de seguridad disponible.", False))
+            mybox(Msg.err, traducir("ERROR", False), traducir("No hay ninguna copia de seguridad disponible.", False))
             Exit Sub
         End If
         If (backupsDisponibles.SelectedIndex = -1) Then
-            mybox(2, traducir("ERROR", False), traducir("Debes seleccionar una copia de seguridad de la lista antes de continuar.", False))
+            mybox(Msg.err, traducir("ERROR", False), traducir("Debes seleccionar una copia de seguridad de la lista antes de continuar.", False))
             Exit Sub
         End If
         If (mybox(4, traducir("CONFIRMACIÓN", False), traducir("Esta operación es irreversible.", False) & vbCr & vbCr & traducir("¿Estas completamente seguro de que deseas continuar?", False))) Then
@@ -102,7 +102,7 @@ Public Class backupsRest
                     ' Rejected only when both folders are empty. GetFiles throws if either folder
                     ' is missing, which ends in criticalError.
                     If (gamesREADONLY.Count = 0 And carasREADONLY.Count = 0) = True Then
-                        mybox(2, traducir("ERROR", False), traducir("La copia de seguridad seleccionada esta incompleta.", False))
+                        mybox(Msg.err, traducir("ERROR", False), traducir("La copia de seguridad seleccionada esta incompleta.", False))
                         Exit Sub
                     End If
                     ' Runs before anything is deleted, so the data about to be replaced is kept as
@@ -128,7 +128,7 @@ Public Class backupsRest
                     My.Computer.FileSystem.CopyDirectory(f_datos, d_datos, True)
                     'copiamos las caratulas
                     My.Computer.FileSystem.CopyDirectory(f_images, d_caratulas, True)
-                    mybox(1, traducir("TERMINADO", False), traducir("Copia de seguridad restaurada con éxito.", False))
+                    mybox(Msg.information, traducir("TERMINADO", False), traducir("Copia de seguridad restaurada con éxito.", False))
                     RECARGAR = True
                     ' The form closes only after this handler returns, so cargarBackUps below
                     ' still runs.
@@ -138,7 +138,7 @@ Public Class backupsRest
                     My.Computer.FileSystem.DeleteDirectory(d_backup, FileIO.DeleteDirectoryOption.DeleteAllContents)
                     'retiramos de la lista la backup borrada
                     backupsDisponibles.Items.RemoveAt(backupsDisponibles.SelectedIndex)
-                    mybox(1, traducir("TERMINADO", False), traducir("Copia de seguridad eliminada con éxito.", False))
+                    mybox(Msg.information, traducir("TERMINADO", False), traducir("Copia de seguridad eliminada con éxito.", False))
                     RECARGAR = False
                 End If
                 ' Reloads the list on both paths, which also resets the counters and clears the

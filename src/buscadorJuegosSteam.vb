@@ -85,7 +85,7 @@ Public Class buscadorJuegosSteam
         Catch ex As Exception
             ' Any failure while reading the folder, such as the folder not existing, shows this
             ' message and cancels the dialog.
-            Sistema.mybox(2, idioma.traducir("ATENCIÓN", False), idioma.traducir("No se encuentra ningún juego de STEAM en el directorio por defecto.", False))
+            Sistema.mybox(Msg.err, idioma.traducir("ATENCIÓN", False), idioma.traducir("No se encuentra ningún juego de STEAM en el directorio por defecto.", False))
             volver()
         End Try
     End Sub
@@ -129,7 +129,7 @@ Public Class buscadorJuegosSteam
             Next
             ' This counts the files found before duplicate labels are dropped.
             If files.Count = 0 Then
-                Sistema.mybox(2, idioma.traducir("ERROR", False), idioma.traducir("El juego seleccionado no esta actualmente instalado.", False))
+                Sistema.mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("El juego seleccionado no esta actualmente instalado.", False))
             ElseIf files.Count = 1 Then
                 ' Selecting here raises lista_ejecutables_SelectedIndexChanged, which fills
                 ' SELECCIONADO. Aceptar needs that value.
@@ -210,22 +210,22 @@ Public Class buscadorJuegosSteam
             ' SELECCIONADO is non-empty only after an executable has been selected for this game.
             If SELECCIONADO <> "" Then
                 If lista_ejecutables.Items.Count = 0 Then
-                    Sistema.mybox(2, idioma.traducir("ERROR", False), idioma.traducir("El juego seleccionado no esta actualmente instalado.", False))
+                    Sistema.mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("El juego seleccionado no esta actualmente instalado.", False))
                 ElseIf lista_ejecutables.Items.Count = 1 Then
                     elegir(0)
                 ElseIf lista_ejecutables.Items.Count > 1 Then
                     If lista_ejecutables.SelectedIndex <> -1 Then
                         elegir(lista_ejecutables.SelectedIndex)
                     Else
-                        Sistema.mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar el archivo de ejecución del juego.", False))
+                        Sistema.mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar el archivo de ejecución del juego.", False))
                     End If
                 Else
                 End If
             Else
-                Sistema.mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar un juego antes de continuar.", False))
+                Sistema.mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar un juego antes de continuar.", False))
             End If
         Else
-            Sistema.mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar un juego antes de continuar.", False))
+            Sistema.mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar un juego antes de continuar.", False))
         End If
     End Sub
     Public Sub elegir(ByVal pos As Integer)

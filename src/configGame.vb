@@ -188,15 +188,15 @@ Public Class configGame
 
     Public Sub aceptar()
         If tNOMBRE.Text = "" Then
-            mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes indicar un nombre para el ") + TIPO_FICHA + idioma.traducir(" actual."))
+            mybox(Msg.err, idioma.traducir("ERROR"), idioma.traducir("Debes indicar un nombre para el ") + TIPO_FICHA + idioma.traducir(" actual."))
             tNOMBRE.Focus()
         Else
             evaluarCampos(True)
             If tGENEROS.Text = "" Then
-                mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes indicar un género para el ") + TIPO_FICHA + idioma.traducir(" actual."))
+                mybox(Msg.err, idioma.traducir("ERROR"), idioma.traducir("Debes indicar un género para el ") + TIPO_FICHA + idioma.traducir(" actual."))
                 pGENEROS.Focus()
             ElseIf My.Computer.FileSystem.FileExists(tFILE.Text) = False And tFILE.Text.ToLower.StartsWith("steam://") = False Then
-                mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes indicar el archivo ejecutable del ") + TIPO_FICHA + ".")
+                mybox(Msg.err, idioma.traducir("ERROR"), idioma.traducir("Debes indicar el archivo ejecutable del ") + TIPO_FICHA + ".")
             Else
                 While tNOMBRE.Text.Contains("·")
                     tNOMBRE.Text = tNOMBRE.Text.Replace("·", "")
@@ -210,7 +210,7 @@ Public Class configGame
                             Return
                         End If
                     Else
-                        mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar una imagen para el ") + TIPO_FICHA + idioma.traducir(" actual."))
+                        mybox(Msg.err, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar una imagen para el ") + TIPO_FICHA + idioma.traducir(" actual."))
                         Return
                     End If
                 End If
@@ -309,20 +309,20 @@ Public Class configGame
                 actualizarImagen()
             End If
         Catch ex As Exception
-            mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar una imagen valida."))
+            mybox(Msg.err, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar una imagen valida."))
         End Try
     End Sub
 
     Public Sub actualizarArchivo()
         If My.Computer.FileSystem.FileExists(tFILE.Text) = False And tFILE.Text.ToLower.StartsWith("steam://") = False Then
-            mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar un archivo ejecutable valido."))
+            mybox(Msg.err, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar un archivo ejecutable valido."))
             tFILE.Text = ""
         End If
     End Sub
 
     Public Sub actualizarImagen()
         If My.Computer.FileSystem.FileExists(tIMAGEN.Text) = False Or System.IO.Path.GetExtension(tIMAGEN.Text).ToLower <> ".png" Then
-            mybox(2, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar una imagen valida."))
+            mybox(Msg.err, idioma.traducir("ERROR"), idioma.traducir("Debes seleccionar una imagen valida."))
             tIMAGEN.Text = ""
         Else
             previewCaratula.Load(tIMAGEN.Text.Replace("\", IO.Path.DirectorySeparatorChar))

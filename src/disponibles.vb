@@ -177,7 +177,7 @@ inicio:
 
             ' comprobamos que tengamos conexión con la red
             If My.Computer.Network.IsAvailable = False Then
-                mybox(2, idioma.traducir("NO CONECTADO", False), idioma.traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
+                mybox(Msg.err, idioma.traducir("NO CONECTADO", False), idioma.traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
                 Exit Function
             End If
 
@@ -273,7 +273,7 @@ inicio:
                 End Try
             End If
 
-            mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Imposible acceder a los datos del servidor en este momento, por favor intentalo de nuevo más tarde.", False))
+            mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Imposible acceder a los datos del servidor en este momento, por favor intentalo de nuevo más tarde.", False))
 
             Return False
         Else
@@ -426,9 +426,9 @@ inicio:
         If SELECCIONADO = "" Or FALLO_IMAGEN = True Then
 
             If SELECCIONADO = "" Then
-                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar un título antes de continuar.", False))
+                mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar un título antes de continuar.", False))
             Else
-                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("La imagen seleccionada no esta disponible en este momento.", False))
+                mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("La imagen seleccionada no esta disponible en este momento.", False))
             End If
             Exit Sub
         End If
@@ -649,7 +649,7 @@ descargar:
                     Dim error2 As String = email.enviarCorreo(ass, msg)
 
                     If error2 = "" Then
-                        mybox(1, "TERMINADO", "Se ha enviado una solicitud a 'Estudio Lumen' para incluir una imagen del siguiente título:" & vbCr & vbCr & busqueda.Text)
+                        mybox(Prometeo.Msg.information, "TERMINADO", "Se ha enviado una solicitud a 'Estudio Lumen' para incluir una imagen del siguiente título:" & vbCr & vbCr & busqueda.Text)
                         añadirSolicitudCaratula(busqueda.Text)
                     Else
                         criticalError()
@@ -660,7 +660,7 @@ descargar:
 
 
             Else
-                mybox(2, "ERROR", "Ya se ha realizado una solicitud para el título actual.")
+                mybox(Msg.err, "ERROR", "Ya se ha realizado una solicitud para el título actual.")
             End If
 
         Else

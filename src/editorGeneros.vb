@@ -74,7 +74,7 @@ Public Class editorGeneros
         ' Saving requires at least one genre. Only a successful save sets DialogResult to OK.
         If lista_generos.Items.Count > 0 Then
             If guardarListaGeneros(Me.lista_generos) Then
-                mybox(1, idioma.traducir("TERMINADO", False), idioma.traducir("La lista de géneros ha sido actualizada con éxito.", False))
+                mybox(Msg.information, idioma.traducir("TERMINADO", False), idioma.traducir("La lista de géneros ha sido actualizada con éxito.", False))
 
 
                 DialogResult = Windows.Forms.DialogResult.OK
@@ -83,7 +83,7 @@ Public Class editorGeneros
             End If
 
         Else
-            mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Debes agregar al menos un género antes de continuar.", False))
+            mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Debes agregar al menos un género antes de continuar.", False))
         End If
 
     End Sub
@@ -144,7 +144,7 @@ Public Class editorGeneros
     Private Sub btnSave_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles btnSave.LinkClicked
         Try
             If tNOMBRE.Text = idioma.traducir("TODOS", False) Or tNOMBRE.Text = "*" Then
-                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("El género indicado no es valido.", False))
+                mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("El género indicado no es valido.", False))
                 Exit Sub
             End If
 

@@ -113,7 +113,7 @@ Public Class logo
         Activacion.renovarShortcuts()
 
         If My.Computer.FileSystem.FileExists(Sistema.f_serverComm) = False Then
-            Sistema.mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Falta uno de los archivos de ejecución del programa.", False) + vbCr & vbCr + _
+            Sistema.mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Falta uno de los archivos de ejecución del programa.", False) + vbCr & vbCr + _
                   idioma.traducir("Descarga el programa de nuevo para continuar.", False))
             salida()
         End If

@@ -222,7 +222,7 @@ VAMOS_ZOOM:
         If conectado() Then
             abrirRuta("http://www.studio.example/")
         Else
-            mybox(2, traducir("NO CONECTADO", False), traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
+            mybox(Msg.err, traducir("NO CONECTADO", False), traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
         End If
     End Sub
     Public Sub AcercaDe()

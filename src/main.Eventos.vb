@@ -207,10 +207,10 @@ Partial Public Class main
                             'actualización cancelada!
                         End If
                     Else
-                        mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar el panel de configuración.", False))
+                        mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar el panel de configuración.", False))
                     End If
                 Catch ex As Exception
-                    mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar el panel de configuración.", False))
+                    mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar el panel de configuración.", False))
                 End Try
 
                 ' Switched back on even when loading failed, since every failure above is caught.
@@ -412,18 +412,18 @@ Partial Public Class main
                             End If
                         Else
                             If (modoJuegos.Checked) Then
-                                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del juego seleccionado.", False))
+                                mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del juego seleccionado.", False))
                             Else
-                                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del programa seleccionado.", False))
+                                mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del programa seleccionado.", False))
                             End If
                         End If
                     End Using
 
                 Catch ex As Exception
                     If (modoJuegos.Checked) Then
-                        mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del juego seleccionado.", False))
+                        mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del juego seleccionado.", False))
                     Else
-                        mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del programa seleccionado.", False))
+                        mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Se ha producido un error al cargar la ficha del programa seleccionado.", False))
                     End If
                 End Try
 

@@ -74,9 +74,9 @@ Partial Public Class main
 
     Private Sub estadoRed_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles estadoRed.Click
         If conectado() = True Then
-            mybox(1, idioma.traducir("CONECTADO", False), idioma.traducir("Conexión establecida con el servidor.", False))
+            mybox(Msg.information, idioma.traducir("CONECTADO", False), idioma.traducir("Conexión establecida con el servidor.", False))
         Else
-            mybox(2, idioma.traducir("NO CONECTADO", False), idioma.traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
+            mybox(Msg.err, idioma.traducir("NO CONECTADO", False), idioma.traducir("Imposible acceder al servidor, no hay acceso a la red.", False))
         End If
     End Sub
 
@@ -196,7 +196,7 @@ Partial Public Class main
                     Else
                         ' With an empty grid nothing is drawn or saved, but the restore block still
                         ' resets the background colour.
-                        mybox(2, idioma.traducir("AVISO", False), idioma.traducir("No existe ningún elemento en la colección.", False))
+                        mybox(Msg.err, idioma.traducir("AVISO", False), idioma.traducir("No existe ningún elemento en la colección.", False))
                     End If
                 Else
                     ' Export always works on the grid, so the view is switched first and the method
@@ -431,7 +431,7 @@ Partial Public Class main
                         Me.reiniciar()
                         Exit While
                     Else
-                        mybox(2, idioma.traducir("ERROR", False), idioma.traducir("La contraseña proporcionada NO es valida, por favor introduce otra.", False))
+                        mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("La contraseña proporcionada NO es valida, por favor introduce otra.", False))
                         PANTALLA_PASS.pass.Text = ""
                     End If
                 End While
@@ -457,7 +457,7 @@ Partial Public Class main
                 End If
                 Exit While
             Else
-                mybox(2, idioma.traducir("ERROR", False), idioma.traducir("La contraseña introducida es incorrecta.", False))
+                mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("La contraseña introducida es incorrecta.", False))
                 PANTALLA_PASS.pass.Text = ""
             End If
         End While

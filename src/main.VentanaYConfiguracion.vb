@@ -59,7 +59,7 @@ Partial Public Class main
         Try
             Process.Start(exe)
         Catch ex As Exception
-            mybox(2, traducir("ERROR", False), traducir("Se ha producido un error al reiniciar el programa.", False) _
+            mybox(Msg.err, traducir("ERROR", False), traducir("Se ha producido un error al reiniciar el programa.", False) _
                   & vbCr & vbCr & traducir("Deberás reiniciarlo manualmente, disculpa las molestias.", False))
         End Try
         End
@@ -235,7 +235,7 @@ Partial Public Class main
             a.ShowDialog()
         Else
             If avisar Then
-                mybox(1, traducir("LICENCIA CORRECTA", False), traducir("El programa ya ha sido activado en este equipo.", False))
+                mybox(Msg.information, traducir("LICENCIA CORRECTA", False), traducir("El programa ya ha sido activado en este equipo.", False))
             End If
         End If
     End Sub

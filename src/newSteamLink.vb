@@ -5,7 +5,7 @@ Public Class newSteamLink
 
     Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         If tID.Text.Trim = "" Then
-            mybox(2, traducir("ERROR", False), traducir("Debes indicar el identificador del juego de Steam.", False))
+            mybox(Msg.err, traducir("ERROR", False), traducir("Debes indicar el identificador del juego de Steam.", False))
             Exit Sub
         End If
         Me.DialogResult = DialogResult.OK

@@ -120,7 +120,7 @@ Preguntar:
                 Else
                     ' Any other file shows an error and reopens the picker until steam.exe is
                     ' chosen or the picker is cancelled.
-                    mybox(2, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar el archivo: STEAM.exe", False))
+                    mybox(Msg.err, idioma.traducir("ERROR", False), idioma.traducir("Debes seleccionar el archivo: STEAM.exe", False))
                     GoTo Preguntar
                 End If
 
