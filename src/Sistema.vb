@@ -361,15 +361,15 @@ fin:
         '
         'Cargando los datos del fichero correspondiente
         Try
-            Dim copiarPrograma As New IO.StreamReader(fileDATOS, System.Text.Encoding.Default, True)
-            Do Until copiarPrograma.EndOfStream
-                Dim DATO() As String = copiarPrograma.ReadLine.Split("·")
+            Dim lector As New IO.StreamReader(fileDATOS, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                Dim DATO() As String = lector.ReadLine.Split("·")
                 NOMBRES.Add(DATO(0))
                 FICHEROS.Add(DATO(1))
                 IMAGES.Add(DATO(2))
                 GENEROS.Add(DATO(3))
             Loop
-            copiarPrograma.Close()
+            lector.Close()
         Catch ex As Exception
             MostrarExcepcion(ex.Message)
         End Try
@@ -414,16 +414,16 @@ fin:
         'con los datos actualizados
         Try
             Dim i2 As Integer = 0
-            Dim guardarPrograma As New StreamWriter(fileDATOS, False, System.Text.Encoding.Default)
+            Dim escritor As New StreamWriter(fileDATOS, False, System.Text.Encoding.Default)
             Do While i2 < NOMBRES.Count
                 Dim NOME_X As String = NOMBRES(i2).ToString
                 Dim FILE_X As String = FICHEROS(i2).ToString
                 Dim IMAG_X As String = IMAGES(i2).ToString
                 Dim GEND_X As String = GENEROS(i2).ToString
-                guardarPrograma.WriteLine(NOME_X & "·" & FILE_X & "·" & IMAG_X & "·" & GEND_X)
+                escritor.WriteLine(NOME_X & "·" & FILE_X & "·" & IMAG_X & "·" & GEND_X)
                 i2 += 1
             Loop
-            guardarPrograma.Close()
+            escritor.Close()
         Catch ex As Exception
             MostrarExcepcion(ex.Message)
         End Try
@@ -435,9 +435,9 @@ fin:
         Dim cargarPorDefecto As Boolean = True
         If My.Computer.FileSystem.FileExists(f_generos) Then
             Try
-                Dim copiarPrograma As New IO.StreamReader(f_generos, System.Text.Encoding.Default, True)
-                editorGeneros.Text = AES.CicloDesencriptar(copiarPrograma.ReadToEnd(), "www.lanrofen.com", 1)
-                copiarPrograma.Close()
+                Dim lector As New IO.StreamReader(f_generos, System.Text.Encoding.Default, True)
+                editorGeneros.Text = AES.CicloDesencriptar(lector.ReadToEnd(), "www.lanrofen.com", 1)
+                lector.Close()
                 If editorGeneros.Text <> "" Then
                     cargarPorDefecto = False
                 Else
@@ -481,9 +481,9 @@ fin:
         Dim cargarPorDefecto As Boolean = True
         If My.Computer.FileSystem.FileExists(f_generos) Then
             Try
-                Dim copiarPrograma As New IO.StreamReader(f_generos, System.Text.Encoding.Default, True)
-                editorGeneros.Text = AES.CicloDesencriptar(copiarPrograma.ReadToEnd(), "www.lanrofen.com", 1)
-                copiarPrograma.Close()
+                Dim lector As New IO.StreamReader(f_generos, System.Text.Encoding.Default, True)
+                editorGeneros.Text = AES.CicloDesencriptar(lector.ReadToEnd(), "www.lanrofen.com", 1)
+                lector.Close()
                 If editorGeneros.Text <> "" Then
                     cargarPorDefecto = False
                 Else
@@ -528,9 +528,9 @@ fin:
         Dim cargarPorDefecto As Boolean = True
         If My.Computer.FileSystem.FileExists(f_generos) Then
             Try
-                Dim copiarPrograma As New IO.StreamReader(f_generos, System.Text.Encoding.Default, True)
-                editorGeneros.Text = AES.CicloDesencriptar(copiarPrograma.ReadToEnd(), "www.lanrofen.com", 1)
-                copiarPrograma.Close()
+                Dim lector As New IO.StreamReader(f_generos, System.Text.Encoding.Default, True)
+                editorGeneros.Text = AES.CicloDesencriptar(lector.ReadToEnd(), "www.lanrofen.com", 1)
+                lector.Close()
                 If editorGeneros.Text <> "" Then
                     cargarPorDefecto = False
                 Else
@@ -733,17 +733,17 @@ fin:
         Try
             crearDirs()
             Dim i As Integer = 0
-            Dim utf8_BOM As New RichTextBox
+            Dim contenido As New RichTextBox
             Do While i < ListaGeneros.Items.Count
-                If utf8_BOM.Text = "" Then
-                    utf8_BOM.Text = ListaGeneros.Items(i).ToString.ToUpper
+                If contenido.Text = "" Then
+                    contenido.Text = ListaGeneros.Items(i).ToString.ToUpper
                 Else
-                    utf8_BOM.Text += vbLf & ListaGeneros.Items(i).ToString.ToUpper
+                    contenido.Text += vbLf & ListaGeneros.Items(i).ToString.ToUpper
                 End If
                 i += 1
             Loop
             Dim guardar As New StreamWriter(f_generos, False, System.Text.Encoding.Default)
-            guardar.Write(AES.CicloEncriptar(utf8_BOM.Text, "www.lanrofen.com", 1))
+            guardar.Write(AES.CicloEncriptar(contenido.Text, "www.lanrofen.com", 1))
             guardar.Close()
             Return True
         Catch ex As Exception
@@ -845,9 +845,9 @@ fin:
                     Else
                         'LEEMOS TODOS LOS JUEGOS PARA AÑADIR TODAS LAS IMAGENES NECESARIAS
                         Try
-                            Dim copiarPrograma As New StreamReader(f_juegos, System.Text.Encoding.Default, True)
-                            Do Until copiarPrograma.EndOfStream
-                                Dim DATO() As String = copiarPrograma.ReadLine.Split("·")
+                            Dim lector As New StreamReader(f_juegos, System.Text.Encoding.Default, True)
+                            Do Until lector.EndOfStream
+                                Dim DATO() As String = lector.ReadLine.Split("·")
                                 sonEsta = DATO(0)
                                 son = DATO(1)
                                 sonImgs = DATO(2)
@@ -858,7 +858,7 @@ fin:
                                 Dim demE As String = d_caratulas & sonDirec & "\" & sonName & ".png"
                                 arrayImgsVerificadas.Add(demE.Replace("\", IO.Path.DirectorySeparatorChar))
                             Loop
-                            copiarPrograma.Close()
+                            lector.Close()
                         Catch ex As Exception
 
                         End Try
@@ -873,9 +873,9 @@ fin:
                         End If
                         'LEEMOS TODOS LOS PROGRAMAS PARA AÑADIR TODAS LAS IMAGENES NECESARIAS
                         Try
-                            Dim copiarPrograma As New StreamReader(f_programas, System.Text.Encoding.Default, True)
-                            Do Until copiarPrograma.EndOfStream
-                                Dim DATO() As String = copiarPrograma.ReadLine.Split("·")
+                            Dim lector As New StreamReader(f_programas, System.Text.Encoding.Default, True)
+                            Do Until lector.EndOfStream
+                                Dim DATO() As String = lector.ReadLine.Split("·")
                                 sonEsta = DATO(0)
                                 son = DATO(1)
                                 sonImgs = DATO(2)
@@ -886,7 +886,7 @@ fin:
                                 Dim demE As String = d_caratulas & sonDirec & "\" & sonName & ".png"
                                 arraytodosJuegos.Add(demE.Replace("\", IO.Path.DirectorySeparatorChar))
                             Loop
-                            copiarPrograma.Close()
+                            lector.Close()
                         Catch ex As Exception
 
                         End Try
@@ -969,29 +969,29 @@ fin:
     Public Shared Function añadirSolicitudCaratula(ByVal titulo As String) As Boolean
         titulo = titulo.ToLower
         crearDirs()
-        Dim utf8_BOM As New RichTextBox
+        Dim contenido As New RichTextBox
         Dim ficheroCorrecto As Boolean = False
 
         Try
-            Dim copiarJuego As New StreamReader(f_solicitudes, System.Text.Encoding.Default, True)
-            Do Until copiarJuego.EndOfStream
-                utf8_BOM.Text = AES.CicloDesencriptar(copiarJuego.ReadToEnd(), "www.lanrofen.com", 1)
+            Dim lector As New StreamReader(f_solicitudes, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                contenido.Text = AES.CicloDesencriptar(lector.ReadToEnd(), "www.lanrofen.com", 1)
             Loop
-            copiarJuego.Close()
+            lector.Close()
         Catch ex As Exception
         End Try
 
-        If Not contieneLinea(utf8_BOM, titulo) Then
-            If utf8_BOM.Text = "" Then
-                utf8_BOM.Text = titulo
+        If Not contieneLinea(contenido, titulo) Then
+            If contenido.Text = "" Then
+                contenido.Text = titulo
             Else
-                utf8_BOM.Text += vbLf & titulo
+                contenido.Text += vbLf & titulo
             End If
         End If
         Try
-            Dim guardarJuego As New StreamWriter(f_solicitudes, False, System.Text.Encoding.Default)
-            guardarJuego.Write(AES.CicloEncriptar(utf8_BOM.Text, "www.lanrofen.com", 1))
-            guardarJuego.Close()
+            Dim escritor As New StreamWriter(f_solicitudes, False, System.Text.Encoding.Default)
+            escritor.Write(AES.CicloEncriptar(contenido.Text, "www.lanrofen.com", 1))
+            escritor.Close()
             Return True
         Catch ex As Exception
 
@@ -1001,17 +1001,17 @@ fin:
     Public Shared Function existeSolicitudCaratula(ByVal titulo As String) As Boolean
         titulo = titulo.ToLower
         crearDirs()
-        Dim utf8_BOM As New RichTextBox
+        Dim contenido As New RichTextBox
         Dim ficheroCorrecto As Boolean = False
         Try
-            Dim copiarJuego As New StreamReader(f_solicitudes, System.Text.Encoding.Default, True)
-            Do Until copiarJuego.EndOfStream
-                utf8_BOM.Text = AES.CicloDesencriptar(copiarJuego.ReadToEnd(), "www.lanrofen.com", 1)
+            Dim lector As New StreamReader(f_solicitudes, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                contenido.Text = AES.CicloDesencriptar(lector.ReadToEnd(), "www.lanrofen.com", 1)
             Loop
-            copiarJuego.Close()
+            lector.Close()
         Catch ex As Exception
         End Try
-        If contieneLinea(utf8_BOM, titulo) Then
+        If contieneLinea(contenido, titulo) Then
             Return True
         End If
         Return False
@@ -1025,19 +1025,19 @@ fin:
     Public Shared Function guardarOpcionesLanzamiento(ByVal elemento As String, ByVal tipo As Integer) As Boolean
         elemento = elemento.ToLower
         crearDirs()
-        Dim utf8_BOM As New RichTextBox
+        Dim contenido As New RichTextBox
         Dim resultado As Boolean = False
         Try
-            Dim copiarJuego As New StreamReader(f_opcsLanzamiento, System.Text.Encoding.Default, True)
-            Do Until copiarJuego.EndOfStream
-                utf8_BOM.Text = AES.CicloDesencriptar(copiarJuego.ReadToEnd(), "www.lanrofen.com", 1)
+            Dim lector As New StreamReader(f_opcsLanzamiento, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                contenido.Text = AES.CicloDesencriptar(lector.ReadToEnd(), "www.lanrofen.com", 1)
             Loop
-            copiarJuego.Close()
+            lector.Close()
         Catch ex As Exception
         End Try
         Try
             Dim array As New ArrayList
-            For Each linea As String In utf8_BOM.Lines
+            For Each linea As String In contenido.Lines
                 array.Add(linea.ToLower)
             Next
             Dim pos As Integer = -1
@@ -1054,19 +1054,19 @@ fin:
                 array.RemoveAt(pos)
                 array.Add(elemento & "=" & tipo)
             End If
-            utf8_BOM.Text = ""
+            contenido.Text = ""
             Do While i < array.Count
-                If utf8_BOM.Text = "" Then
-                    utf8_BOM.Text = array(i).ToString
+                If contenido.Text = "" Then
+                    contenido.Text = array(i).ToString
                 Else
-                    utf8_BOM.Text += vbLf & array(i).ToString
+                    contenido.Text += vbLf & array(i).ToString
                 End If
                 i += 1
             Loop
 
-            Dim guardarJuego As New StreamWriter(f_opcsLanzamiento, False, System.Text.Encoding.Default)
-            guardarJuego.Write(AES.CicloEncriptar(utf8_BOM.Text, "www.lanrofen.com", 1))
-            guardarJuego.Close()
+            Dim escritor As New StreamWriter(f_opcsLanzamiento, False, System.Text.Encoding.Default)
+            escritor.Write(AES.CicloEncriptar(contenido.Text, "www.lanrofen.com", 1))
+            escritor.Close()
             resultado = True
         Catch ex As Exception
 
@@ -1081,20 +1081,20 @@ fin:
     Public Shared Function cargarOpcionesLanzamiento(ByVal elemento As String) As Integer
         elemento = elemento.ToLower
         crearDirs()
-        Dim utf8_BOM As New RichTextBox
+        Dim contenido As New RichTextBox
         Dim resultado As Integer = 1
         Try
-            Dim copiarJuego As New StreamReader(f_opcsLanzamiento, System.Text.Encoding.Default, True)
-            Do Until copiarJuego.EndOfStream
-                utf8_BOM.Text = AES.CicloDesencriptar(copiarJuego.ReadToEnd(), "www.lanrofen.com", 1)
+            Dim lector As New StreamReader(f_opcsLanzamiento, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                contenido.Text = AES.CicloDesencriptar(lector.ReadToEnd(), "www.lanrofen.com", 1)
             Loop
-            copiarJuego.Close()
+            lector.Close()
         Catch ex As Exception
         End Try
 
         Dim arrayElems As New ArrayList
         Dim arrayVal As New ArrayList
-        For Each linea As String In utf8_BOM.Lines
+        For Each linea As String In contenido.Lines
             Dim tmp() As String = linea.ToLower.Split("=")
             arrayElems.Add(tmp(0))
             arrayVal.Add(tmp(1))
@@ -1115,11 +1115,11 @@ fin:
         Try
             Sistema.crearDirs()
             Try
-                Dim copiarPrograma As New IO.StreamReader(f_ultimosElems, System.Text.Encoding.Default, True)
-                Do Until copiarPrograma.EndOfStream
-                    array.Add(copiarPrograma.ReadLine)
+                Dim lector As New IO.StreamReader(f_ultimosElems, System.Text.Encoding.Default, True)
+                Do Until lector.EndOfStream
+                    array.Add(lector.ReadLine)
                 Loop
-                copiarPrograma.Close()
+                lector.Close()
             Catch ex As Exception
             End Try
             Dim pos As Integer = array.IndexOf(file)
@@ -1132,14 +1132,14 @@ fin:
             Try
                 Dim i As Integer = 0
                 Dim cont As Integer = 0
-                Dim guardarPrograma As New StreamWriter(f_ultimosElems, False, System.Text.Encoding.Default)
+                Dim escritor As New StreamWriter(f_ultimosElems, False, System.Text.Encoding.Default)
                 Do While cont < maxLista And cont < array.Count
 
-                    guardarPrograma.WriteLine(array(i).ToString)
+                    escritor.WriteLine(array(i).ToString)
                     i += 1
                     cont += 1
                 Loop
-                guardarPrograma.Close()
+                escritor.Close()
             Catch ex As Exception
                 'Imposible guardar 
             End Try
@@ -1161,15 +1161,15 @@ fin:
         Try
             Dim nombre As String = Path.GetFileNameWithoutExtension(F).ToLower
             'Buscamos si el juego esta en dicha lista
-            Dim copiarJuego As New StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
-            Do Until copiarJuego.EndOfStream
-                Dim lin() As String = copiarJuego.ReadLine.Split("=")
+            Dim lector As New StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                Dim lin() As String = lector.ReadLine.Split("=")
                 If lin(0) = nombre Then
                     Tiempo_in_min = lin(1)
                     Exit Do
                 End If
             Loop
-            copiarJuego.Close()
+            lector.Close()
             Tiempo_in_min_RES_f = Tiempo_in_min \ 60
             Tiempo_RES_f = Tiempo_in_min Mod 60
             Tiempo_in_h = Tiempo_in_min_RES_f \ 60
@@ -1192,15 +1192,15 @@ fin:
         Try
             Dim nombre As String = Path.GetFileNameWithoutExtension(F).ToLower
             'Buscamos si el juego esta en dicha lista
-            Dim copiarJuego As New StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
-            Do Until copiarJuego.EndOfStream
-                Dim lin() As String = copiarJuego.ReadLine.Split("=")
+            Dim lector As New StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                Dim lin() As String = lector.ReadLine.Split("=")
                 If lin(0) = nombre Then
                     Tiempo_in_min = lin(1)
                     Exit Do
                 End If
             Loop
-            copiarJuego.Close()
+            lector.Close()
             Return Tiempo_in_min
         Catch ex As Exception
             Return 0
@@ -1210,9 +1210,9 @@ fin:
         Dim devolver As String = "NULL"
         Sistema.crearDirs()
         Try
-            Dim copiarPrograma As New IO.StreamReader(f_parameters, System.Text.Encoding.Default, True)
-            Do Until copiarPrograma.EndOfStream
-                Dim strActual() As String = copiarPrograma.ReadLine.Split(New Char() {"="c}, 2)
+            Dim lector As New IO.StreamReader(f_parameters, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                Dim strActual() As String = lector.ReadLine.Split(New Char() {"="c}, 2)
                 NOMBRE = NOMBRE.ToLower
                 If strActual.Length = 2 Then
                     If strActual(0).ToLower = NOMBRE Then
@@ -1221,7 +1221,7 @@ fin:
                     End If
                 End If
             Loop
-            copiarPrograma.Close()
+            lector.Close()
         Catch ex As Exception
             devolver = "NULL"
         End Try
@@ -1233,21 +1233,21 @@ fin:
         Dim listaParams As New ArrayList
         Sistema.crearDirs()
         Try
-            Dim copiarPrograma As New IO.StreamReader(f_parameters, System.Text.Encoding.Default, True)
-            Do Until copiarPrograma.EndOfStream
-                Dim strActual() As String = copiarPrograma.ReadLine.Split(New Char() {"="c}, 2)
+            Dim lector As New IO.StreamReader(f_parameters, System.Text.Encoding.Default, True)
+            Do Until lector.EndOfStream
+                Dim strActual() As String = lector.ReadLine.Split(New Char() {"="c}, 2)
                 If strActual.Length = 2 Then
                     listaNames.Add(strActual(0))
                     listaParams.Add(strActual(1))
                 End If
             Loop
-            copiarPrograma.Close()
+            lector.Close()
         Catch ex As Exception
 
         End Try
         Dim guardado As Boolean = False
         Try
-            Dim guardarPrograma As New StreamWriter(f_parameters, False, System.Text.Encoding.Default)
+            Dim escritor As New StreamWriter(f_parameters, False, System.Text.Encoding.Default)
             Do While i < listaNames.Count
                 Try
                     Dim strActual As String = NOMBRE.ToLower
@@ -1255,20 +1255,20 @@ fin:
                     Dim pAct As String = listaParams(i).ToString
                     If strActual = nAct Then
                         If PARAMETROS <> "" Then
-                            guardarPrograma.WriteLine(NOMBRE & "=" & PARAMETROS)
+                            escritor.WriteLine(NOMBRE & "=" & PARAMETROS)
                         End If
                         guardado = True
                     Else
-                        If pAct <> "" Then guardarPrograma.WriteLine(nAct & "=" & pAct)
+                        If pAct <> "" Then escritor.WriteLine(nAct & "=" & pAct)
                     End If
                 Catch ex As Exception
                 End Try
                 i += 1
             Loop
             If Not guardado Then
-                If PARAMETROS <> "" Then guardarPrograma.WriteLine(NOMBRE & "=" & PARAMETROS)
+                If PARAMETROS <> "" Then escritor.WriteLine(NOMBRE & "=" & PARAMETROS)
             End If
-            guardarPrograma.Close()
+            escritor.Close()
         Catch ex As Exception
 
         End Try
