@@ -4,16 +4,16 @@ Public Class NuevasImagenes
     Dim Moviendose As Boolean = False, PrimerMov As Boolean = False
     Dim posicionInicialCursorX = 0, posicionInicialCursorY = 0
 
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown 'EVENTO DE LA BARRA PARA MOVER POR PANTALLA EL FORMULARIO
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown 'EVENTO DE LA BARRA PARA MOVER POR PANTALLA EL FORMULARIO
         Moviendose = True
     End Sub
 
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp 'EVENTO DE LA BARRA PARA MOVER POR PANTALLA EL FORMULARIO
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp 'EVENTO DE LA BARRA PARA MOVER POR PANTALLA EL FORMULARIO
         Moviendose = False
         PrimerMov = False
     End Sub
 
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove 'EVENTO DE LA BARRA PARA MOVER POR PANTALLA EL FORMULARIO
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove 'EVENTO DE LA BARRA PARA MOVER POR PANTALLA EL FORMULARIO
         MoveForm(e)
     End Sub
 

@@ -10,17 +10,17 @@ Public Class avisoLic
     Dim posicionInicialCursorY = 0
 
     '************* MOVER VENTANA ********************************************
-    Private Sub dropbox_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseDown, pmenu1.MouseDown
+    Private Sub arrastre_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseDown, pmenu1.MouseDown
         Moviendose = True
     End Sub
 
-    Private Sub dropbox_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseUp, pmenu1.MouseUp
+    Private Sub arrastre_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseUp, pmenu1.MouseUp
         Moviendose = False
         ' Clearing this makes the next drag take a fresh grab offset.
         PrimerMov = False
     End Sub
 
-    Private Sub dropbox_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove
+    Private Sub arrastre_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove
         MoveForm(e)
     End Sub
 

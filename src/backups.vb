@@ -9,14 +9,14 @@ Public Class backups
     ''' </summary>
     Public CANCELAR As Boolean = False
 
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown, titulo.MouseDown
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown, titulo.MouseDown
         Moviendose = True
     End Sub
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp, titulo.MouseUp
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp, titulo.MouseUp
         Moviendose = False
         PrimerMov = False
     End Sub
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove, titulo.MouseMove
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove, titulo.MouseMove
         Me.MoveForm(e)
     End Sub
     Sub MoveForm(ByVal e As System.Windows.Forms.MouseEventArgs)

@@ -15,14 +15,14 @@ Public Class backupsRest
     ''' The detail labels share these handlers, so the window can be dragged from them as well as
     ''' from the title bar.
     ''' </summary>
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown, contP.MouseDown, contJ.MouseDown, tam.MouseDown
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown, contP.MouseDown, contJ.MouseDown, tam.MouseDown
         Moviendose = True
     End Sub
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp, contP.MouseUp, contJ.MouseUp, tam.MouseUp
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp, contP.MouseUp, contJ.MouseUp, tam.MouseUp
         Moviendose = False
         PrimerMov = False
     End Sub
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove, contP.MouseMove, contJ.MouseMove, tam.MouseMove
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove, contP.MouseMove, contJ.MouseMove, tam.MouseMove
         'Aquí tiramos el código que mueve la ventana cliqueando (y arrastrando) en el menú
         MoveForm(e)
     End Sub

@@ -9,14 +9,14 @@ Public Class buscadorJuegosSteam
     Public SELECCIONADO As String = ""
     Dim AVISO_MAS_DE_UN_ARCHIVO As Boolean = False
     'FORMULARIO
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown
         Moviendose = True
     End Sub
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp
         Moviendose = False
         PrimerMov = False
     End Sub
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove
         MoveForm(e)
     End Sub
     Public Sub MoveForm(ByVal e As System.Windows.Forms.MouseEventArgs)
@@ -247,7 +247,7 @@ Public Class buscadorJuegosSteam
         ' A ListBox's Text is the selected item's text, or empty when nothing is selected.
         SELECCIONADO = lista_ejecutables.Text
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
+    Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         seleccionar()
     End Sub
 End Class

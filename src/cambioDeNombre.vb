@@ -6,19 +6,19 @@ Public Class cambioDeNombre
     Dim posicionInicialCursorX = 0
     Dim posicionInicialCursorY = 0
 
-    Private Sub dropbox_MouseDown( _
+    Private Sub arrastre_MouseDown( _
     ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
     Handles titulo.MouseDown, pmenu1.MouseDown
         Moviendose = True
     End Sub
-    Private Sub dropbox_MouseUp( _
+    Private Sub arrastre_MouseUp( _
     ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
     Handles titulo.MouseUp, pmenu1.MouseUp
         Moviendose = False
         ' Clearing this makes the next drag capture a fresh grab point.
         PrimerMov = False
     End Sub
-    Private Sub dropbox_MouseMove( _
+    Private Sub arrastre_MouseMove( _
     ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
     Handles titulo.MouseMove, pmenu1.MouseMove
         MoveForm(e)

@@ -4,14 +4,14 @@ Public Class creditos
     Dim posicionInicialCursorX = 0
     Dim posicionInicialCursorY = 0
 
-    Private Sub dropbox_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseDown, pmenu1.MouseDown
+    Private Sub arrastre_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseDown, pmenu1.MouseDown
         Moviendose = True
     End Sub
-    Private Sub dropbox_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseUp, pmenu1.MouseUp
+    Private Sub arrastre_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseUp, pmenu1.MouseUp
         Moviendose = False
         PrimerMov = False
     End Sub
-    Private Sub dropbox_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseMove, pmenu1.MouseMove
+    Private Sub arrastre_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseMove, pmenu1.MouseMove
         MoveForm(e)
     End Sub
     Sub MoveForm(ByVal e As System.Windows.Forms.MouseEventArgs)
@@ -66,15 +66,15 @@ Public Class creditos
         Me.btnClose.BackgroundImage = Me.icls0.BackgroundImage
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.Click
+    Private Sub link_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.Click
         abrirRuta("http://www.northwindstudio.example")
     End Sub
 
-    Private Sub Label1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.MouseHover
+    Private Sub link_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.MouseHover
         link.ForeColor = System.Drawing.Color.GreenYellow
     End Sub
 
-    Private Sub Label1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.MouseLeave
+    Private Sub link_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link.MouseLeave
         link.ForeColor = System.Drawing.Color.White
     End Sub
 End Class

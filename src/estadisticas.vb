@@ -4,14 +4,14 @@ Imports System.Threading 'para delays
 Imports System.Drawing.Imaging
 Public Class estadisticas
 #Region "CONTROL [MOVER] - [MAX/MIN] EL FORMULARIO"
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown 'Evento para poder mover la ventana
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown 'Evento para poder mover la ventana
         Moviendose = True
     End Sub
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp 'Evento para poder mover la ventana
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp 'Evento para poder mover la ventana
         Moviendose = False
         PrimerMov = False
     End Sub
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove 'Evento para poder mover la ventana
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove 'Evento para poder mover la ventana
         MoveForm(e)
     End Sub
     Private Moviendose As Boolean = False

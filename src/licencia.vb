@@ -5,17 +5,17 @@ Public Class licencia
     Dim posicionInicialCursorX = 0
     Dim posicionInicialCursorY = 0
 
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles titulo.MouseDown, pmenu1.MouseDown
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles titulo.MouseDown, pmenu1.MouseDown
         Moviendose = True
     End Sub
 
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles titulo.MouseUp, pmenu1.MouseUp
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles titulo.MouseUp, pmenu1.MouseUp
         Moviendose = False
         ' Clearing PrimerMov makes the next drag record a fresh grab point.
         PrimerMov = False
     End Sub
 
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles titulo.MouseMove, pmenu1.MouseMove
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles titulo.MouseMove, pmenu1.MouseMove
         MoveForm(e)
     End Sub
 

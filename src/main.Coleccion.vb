@@ -209,7 +209,7 @@ VAMOS_ZOOM:
     Private Sub VerJuegosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles modoJuegos.Click
         cambiarAjuegos()
     End Sub
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles modoProgramas.Click
+    Private Sub modoProgramas_Click(sender As Object, e As EventArgs) Handles modoProgramas.Click
         cambiarAprogramas()
     End Sub
     Private Sub verGames_Click(sender As Object, e As EventArgs) Handles verGames.Click

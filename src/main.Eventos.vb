@@ -463,19 +463,19 @@ Partial Public Class main
 
 #Region "EVENTOS RESTO"
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miniLogo.Click
+    Private Sub miniLogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miniLogo.Click
         AcercaDe()
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tituloPrograma.Click
+    Private Sub tituloPrograma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tituloPrograma.Click
         AcercaDe()
     End Sub
 
-    Private Sub PictureBox1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_ADD_J2.Click
+    Private Sub BTN_ADD_J2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_ADD_J2.Click
         addJuegoPrograma("juego")
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_ADD_P2.Click
+    Private Sub BTN_ADD_P2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_ADD_P2.Click
         ' Adding programs requires a licence, while adding games does not.
         If (getEstadoLicencia()) Then
             addJuegoPrograma("programa")
@@ -528,7 +528,7 @@ Partial Public Class main
         borrarTodo("games")
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_DEL2.Click
+    Private Sub BTN_DEL2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_DEL2.Click
         borrarTodo("programs")
     End Sub
 

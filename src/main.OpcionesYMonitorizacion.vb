@@ -486,7 +486,7 @@ Partial Public Class main
         btnStats()
     End Sub
 
-    Private Sub PictureBox1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles verStats.Click
+    Private Sub verStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles verStats.Click
         btnStats()
     End Sub
 

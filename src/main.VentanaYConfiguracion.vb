@@ -8,17 +8,17 @@ Partial Public Class main
 
 
 
-    Private Sub dropbox_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, tituloPrograma.MouseDown, miniLogo.MouseDown
+    Private Sub arrastre_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, tituloPrograma.MouseDown, miniLogo.MouseDown
         Moviendose = True
 
     End Sub
 
-    Private Sub dropbox_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, tituloPrograma.MouseUp, miniLogo.MouseUp
+    Private Sub arrastre_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, tituloPrograma.MouseUp, miniLogo.MouseUp
         Moviendose = False
         PrimerMov = False
     End Sub
 
-    Private Sub dropbox_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, tituloPrograma.MouseMove, miniLogo.MouseMove
+    Private Sub arrastre_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, tituloPrograma.MouseMove, miniLogo.MouseMove
         MoveForm(e)
     End Sub
     Public Sub MoveForm(e As System.Windows.Forms.MouseEventArgs)
@@ -577,7 +577,7 @@ Partial Public Class main
         addJuegoPrograma("juego")
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As System.EventArgs) Handles BTN_ADD_P1.Click
+    Private Sub BTN_ADD_P1_Click(sender As Object, e As System.EventArgs) Handles BTN_ADD_P1.Click
         addJuegoPrograma("programa")
     End Sub
 

@@ -27,16 +27,16 @@ Public Class myDownloadDialog
 #End Region
 
 #Region " CLASE: VENTANA "
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseDown, MyBase.MouseDown
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseDown, MyBase.MouseDown
         Moviendose = True
     End Sub
 
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseUp, MyBase.MouseUp
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseUp, MyBase.MouseUp
         Moviendose = False
         PrimerMov = False
     End Sub
 
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseMove, MyBase.MouseMove
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles titulo.MouseMove, MyBase.MouseMove
         MoveForm(e)
     End Sub
 
@@ -153,7 +153,7 @@ Public Class myDownloadDialog
         cancelar()
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BGW.DoWork
+    Private Sub BGW_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BGW.DoWork
         Try
             Dim response As System.Net.HttpWebResponse
             Dim sSaveFile As FileStream = Nothing

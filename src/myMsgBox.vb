@@ -4,16 +4,16 @@ Public Class myMsgBox
     Private posicionInicialCursorX = 0
     Private posicionInicialCursorY = 0
 
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles icono.MouseDown, Me.MouseDown, titulo.MouseDown, mensaje.MouseDown
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles icono.MouseDown, Me.MouseDown, titulo.MouseDown, mensaje.MouseDown
         Moviendose = True
     End Sub
 
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles icono.MouseUp, Me.MouseUp, titulo.MouseUp, mensaje.MouseUp
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles icono.MouseUp, Me.MouseUp, titulo.MouseUp, mensaje.MouseUp
         Moviendose = False
         PrimerMov = False
     End Sub
 
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles icono.MouseMove, Me.MouseMove, titulo.MouseMove, mensaje.MouseMove
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles icono.MouseMove, Me.MouseMove, titulo.MouseMove, mensaje.MouseMove
         MoveForm(e)
     End Sub
 
@@ -71,7 +71,7 @@ Public Class myMsgBox
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnX.Click
+    Private Sub btnX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnX.Click
         ' The close button returns Cancel, the same as btn0.
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub

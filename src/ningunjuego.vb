@@ -8,7 +8,7 @@ Public Class ningunjuego
 
     'Manejadores del evento cuando se presiona el botón izquierdo del ratón dentro del control seleccionado
     'Al presionar el botón variable Moviendose = true
-    Private Sub dropbox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown
+    Private Sub arrastre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseDown, titulo.MouseDown
         ' Any mouse button starts the drag, not only the left one.
         Moviendose = True
     End Sub
@@ -16,7 +16,7 @@ Public Class ningunjuego
     'Cuando levantamos el botón izquierdo del ratón.
     'Ponemos a moviendose = false y como un mouse down solo ocurre una vez ponemos primer mov a false
     'esto es para saber cuándo fue el primer movimiento.
-    Private Sub dropbox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp
+    Private Sub arrastre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseUp, titulo.MouseUp
         Moviendose = False
         ' Clearing PrimerMov makes the next drag take a fresh grab offset. Without it, the offset
         ' from the previous drag would make the window jump.
@@ -25,7 +25,7 @@ Public Class ningunjuego
 
     'Este deberá llamar a la función que mueve la ventana. Aunque puede ser que se mueva sin necesidad de levantar antes 
     'el ratón.
-    Private Sub dropbox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove
+    Private Sub arrastre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pmenu1.MouseMove, titulo.MouseMove
         ' MouseMove also fires with no button pressed. MoveForm does nothing unless Moviendose is
         ' set.
         MoveForm(e)
