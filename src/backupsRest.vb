@@ -43,7 +43,6 @@ Public Class backupsRest
                 Me.Location = New Point(e.X + Me.Location.X - posicionInicialCursorX, e.Y + Me.Location.Y - posicionInicialCursorY)
             End If
         Catch ex As Exception
-            Dim x = ex
         End Try
     End Sub
     Public Sub cerrar()    'al llamar a esto se cerrará el formulario
@@ -114,13 +113,11 @@ Public Class backupsRest
                         My.Computer.FileSystem.DeleteDirectory(d_caratulas,
                                FileIO.DeleteDirectoryOption.DeleteAllContents)
                     Catch ex As Exception
-                        Dim x = ex
                     End Try
                     Try
                         My.Computer.FileSystem.DeleteDirectory(d_datos,
                                FileIO.DeleteDirectoryOption.DeleteAllContents)
                     Catch ex As Exception
-                        Dim x = ex
                     End Try
                     'volvemos a crear los directorios
                     crearDirs()
@@ -171,7 +168,6 @@ Public Class backupsRest
                 backupsDisponibles.Items.Add(IO.Path.GetFileName(folder.FullName))
             Next
         Catch ex As Exception
-            Dim x = ex
         End Try
         ' Sorting is applied after filling, so SelectedIndex and Text follow folder-name order.
         backupsDisponibles.Sorted = True

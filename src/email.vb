@@ -26,14 +26,14 @@ Friend Class email
             cliente = New SmtpClient
 
             'Creamos instancia del ensamblado
-            Dim instanciaCliente As System.Reflection.Assembly = System.Reflection.Assembly.LoadFrom(Sistema.f_serverComm)
+            Dim ensamblado As System.Reflection.Assembly = System.Reflection.Assembly.LoadFrom(Sistema.f_serverComm)
             ' The SMTP client comes from an assembly loaded at run time and is called late bound,
             ' so a missing type or member fails only here.
-            Dim aReiniciar As Object = instanciaCliente.CreateInstance("PhoenixServerComm.ServerAccess")
+            Dim accesoServidor As Object = ensamblado.CreateInstance("PhoenixServerComm.ServerAccess")
 
             'Obtenemos el cliente SMTP
             cliente.Dispose()
-            cliente = aReiniciar.getClienteSmtp
+            cliente = accesoServidor.getClienteSmtp
 
             'Enviamos el mensaje. Si falla, seguimos intentándolo 5 veces:
             Try

@@ -476,11 +476,11 @@ VAMOS_ZOOM:
 
                     Else
 
-                        Dim generoMayuscula As String = genreGames.ToLower
+                        Dim generoMinuscula As String = genreGames.ToLower
 
                         ' The genre filter is a case-insensitive substring test, so "RPG" matches
                         ' "Action,RPG" and also "ARPG".
-                        If generoMayuscula.Contains(FILTRO_GENERO.ToLower) Then
+                        If generoMinuscula.Contains(FILTRO_GENERO.ToLower) Then
 
 
                             If modoParrilla.Checked Then

@@ -58,7 +58,7 @@ Public Class myDownloadDialog
 #End Region
 
 #Region " CLASE: PRINCIPAL "
-    Private Sub mainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub myDownloadDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cargarIdioma()
         ' The download starts once the window has its handle, so the worker's Invoke calls can reach it.
         BGW.RunWorkerAsync()
