@@ -170,6 +170,10 @@ Partial Public Class main
                         End If
 
                         Me.VisorParrilla.DrawToBitmap(salvar, rectSalvar)
+                        ' Mono draws no child controls into the bitmap, so each cover is drawn in its place.
+                        For Each miniatura As Control In Me.VisorParrilla.Controls
+                            miniatura.DrawToBitmap(salvar, miniatura.Bounds)
+                        Next
                         salvar.Save(ruta.Replace("\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Jpeg)
 
                         Dim preview As capturas = New capturas

@@ -102,6 +102,29 @@ Public Class ColeccionTests
     End Sub
 
     <Fact>
+    Public Sub LaGaleriaExportadaMuestraLasCaratulas()
+        BorrarDatos()
+        Imagen(Sistema.d_caratulas & "caratulas\a.png")
+        File.WriteAllText(Sistema.f_juegos, "Alfa·/juegos/alfa.exe·caratulas\a·ROL" & vbCrLf)
+        Sistema.fileDATOS = Sistema.f_juegos
+        Dim galeria As Drawing.Bitmap = Nothing
+        Using d As New Dialogos, m As New main
+            m.modoJuegos.Checked = True
+            m.modoParrilla.Checked = True
+            m.cargarJuegosProgramas()
+            Dim caratula As Drawing.Rectangle = m.VisorParrilla.Controls(0).Bounds
+            d.Responder(Of capturas)(Sub(c)
+                                         galeria = New Drawing.Bitmap(c.preview.Image)
+                                         c.DialogResult = DialogResult.Cancel
+                                     End Sub)
+            m.GuardarGaleria(False)
+            Assert.Empty(d.Inesperados)
+            Dim centro As Drawing.Color = galeria.GetPixel(caratula.X + caratula.Width \ 2, caratula.Y + caratula.Height \ 2)
+            Assert.NotEqual(galeria.GetPixel(galeria.Width - 2, galeria.Height - 2).ToArgb(), centro.ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ElFiltroDeGeneroMuestraYBuscaSoloSusEntradas()
         BorrarDatos()
         Imagen(Sistema.d_caratulas & "caratulas\a.png")

@@ -73,10 +73,11 @@ Friend Module Entorno
         Sistema.crearDirs()
     End Sub
 
-    ''' <summary>Writes a blank PNG at path (backslashes allowed) and returns the path.</summary>
+    ''' <summary>Writes a red PNG at path (backslashes allowed) and returns the path.</summary>
     Function Imagen(ByVal ruta As String) As String
         Directory.CreateDirectory(Path.GetDirectoryName(ruta.Replace("\", "/")))
-        Using b As New Drawing.Bitmap(4, 4)
+        Using b As New Drawing.Bitmap(4, 4), g As Drawing.Graphics = Drawing.Graphics.FromImage(b)
+            g.Clear(Drawing.Color.Red)
             b.Save(ruta.Replace("\", "/"), Drawing.Imaging.ImageFormat.Png)
         End Using
         Return ruta
