@@ -361,15 +361,15 @@ fin:
         '
         'Cargando los datos del fichero correspondiente
         Try
-            Dim lector As New IO.StreamReader(fileDATOS, System.Text.Encoding.Default, True)
-            Do Until lector.EndOfStream
-                Dim DATO() As String = lector.ReadLine.Split("·")
-                NOMBRES.Add(DATO(0))
-                FICHEROS.Add(DATO(1))
-                IMAGES.Add(DATO(2))
-                GENEROS.Add(DATO(3))
-            Loop
-            lector.Close()
+            Using lector As New IO.StreamReader(fileDATOS, System.Text.Encoding.Default, True)
+                Do Until lector.EndOfStream
+                    Dim DATO() As String = lector.ReadLine.Split("·")
+                    NOMBRES.Add(DATO(0))
+                    FICHEROS.Add(DATO(1))
+                    IMAGES.Add(DATO(2))
+                    GENEROS.Add(DATO(3))
+                Loop
+            End Using
         Catch ex As Exception
             MostrarExcepcion(ex.Message)
         End Try
@@ -845,20 +845,20 @@ fin:
                     Else
                         'LEEMOS TODOS LOS JUEGOS PARA AÑADIR TODAS LAS IMAGENES NECESARIAS
                         Try
-                            Dim lector As New StreamReader(f_juegos, System.Text.Encoding.Default, True)
-                            Do Until lector.EndOfStream
-                                Dim DATO() As String = lector.ReadLine.Split("·")
-                                sonEsta = DATO(0)
-                                son = DATO(1)
-                                sonImgs = DATO(2)
-                                sonGenero = DATO(3)
-                                Dim sonImg() As String = sonImgs.Split("\")
-                                Dim sonDirec As String = sonImg(0)
-                                Dim sonName As String = sonImg(1)
-                                Dim demE As String = d_caratulas & sonDirec & "\" & sonName & ".png"
-                                arrayImgsVerificadas.Add(demE.Replace("\", IO.Path.DirectorySeparatorChar))
-                            Loop
-                            lector.Close()
+                            Using lector As New StreamReader(f_juegos, System.Text.Encoding.Default, True)
+                                Do Until lector.EndOfStream
+                                    Dim DATO() As String = lector.ReadLine.Split("·")
+                                    sonEsta = DATO(0)
+                                    son = DATO(1)
+                                    sonImgs = DATO(2)
+                                    sonGenero = DATO(3)
+                                    Dim sonImg() As String = sonImgs.Split("\")
+                                    Dim sonDirec As String = sonImg(0)
+                                    Dim sonName As String = sonImg(1)
+                                    Dim demE As String = d_caratulas & sonDirec & "\" & sonName & ".png"
+                                    arrayImgsVerificadas.Add(demE.Replace("\", IO.Path.DirectorySeparatorChar))
+                                Loop
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -873,20 +873,20 @@ fin:
                         End If
                         'LEEMOS TODOS LOS PROGRAMAS PARA AÑADIR TODAS LAS IMAGENES NECESARIAS
                         Try
-                            Dim lector As New StreamReader(f_programas, System.Text.Encoding.Default, True)
-                            Do Until lector.EndOfStream
-                                Dim DATO() As String = lector.ReadLine.Split("·")
-                                sonEsta = DATO(0)
-                                son = DATO(1)
-                                sonImgs = DATO(2)
-                                sonGenero = DATO(3)
-                                Dim sonImg() As String = sonImgs.Split("\")
-                                Dim sonDirec As String = sonImg(0)
-                                Dim sonName As String = sonImg(1)
-                                Dim demE As String = d_caratulas & sonDirec & "\" & sonName & ".png"
-                                arraytodosJuegos.Add(demE.Replace("\", IO.Path.DirectorySeparatorChar))
-                            Loop
-                            lector.Close()
+                            Using lector As New StreamReader(f_programas, System.Text.Encoding.Default, True)
+                                Do Until lector.EndOfStream
+                                    Dim DATO() As String = lector.ReadLine.Split("·")
+                                    sonEsta = DATO(0)
+                                    son = DATO(1)
+                                    sonImgs = DATO(2)
+                                    sonGenero = DATO(3)
+                                    Dim sonImg() As String = sonImgs.Split("\")
+                                    Dim sonDirec As String = sonImg(0)
+                                    Dim sonName As String = sonImg(1)
+                                    Dim demE As String = d_caratulas & sonDirec & "\" & sonName & ".png"
+                                    arraytodosJuegos.Add(demE.Replace("\", IO.Path.DirectorySeparatorChar))
+                                Loop
+                            End Using
                         Catch ex As Exception
 
                         End Try

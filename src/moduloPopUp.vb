@@ -137,37 +137,37 @@ Public Class moduloPopUp
 
             Try
                 'Recuperamos los juegos
-                Dim sr2 As New System.IO.StreamReader(Sistema.f_juegos, System.Text.Encoding.Default, True)
-                Dim str_Elemento() As String
-                Dim linea As String
-                While Not sr2.EndOfStream
+                Using sr2 As New System.IO.StreamReader(Sistema.f_juegos, System.Text.Encoding.Default, True)
+                    Dim str_Elemento() As String
+                    Dim linea As String
+                    While Not sr2.EndOfStream
 
-                    linea = sr2.ReadLine()
-                    str_Elemento = linea.Split("·")
-                    'Comprobamos si el juego aún está
-                    If My.Computer.FileSystem.FileExists(str_Elemento(1)) Then
-                        juegos.Add(linea)
-                    End If
+                        linea = sr2.ReadLine()
+                        str_Elemento = linea.Split("·")
+                        'Comprobamos si el juego aún está
+                        If My.Computer.FileSystem.FileExists(str_Elemento(1)) Then
+                            juegos.Add(linea)
+                        End If
 
-                End While
-                sr2.Close()
+                    End While
+                End Using
             Catch ex As Exception
             End Try
 
             Try
                 'Recuperamos los programas
-                Dim sr3 As New System.IO.StreamReader(Sistema.f_programas, System.Text.Encoding.Default, True)
-                Dim str_Elemento() As String
-                Dim linea As String
-                While Not sr3.EndOfStream
-                    linea = sr3.ReadLine()
-                    str_Elemento = linea.Split("·")
+                Using sr3 As New System.IO.StreamReader(Sistema.f_programas, System.Text.Encoding.Default, True)
+                    Dim str_Elemento() As String
+                    Dim linea As String
+                    While Not sr3.EndOfStream
+                        linea = sr3.ReadLine()
+                        str_Elemento = linea.Split("·")
 
-                    If My.Computer.FileSystem.FileExists(str_Elemento(1)) Then
-                        programas.Add(linea)
-                    End If
-                End While
-                sr3.Close()
+                        If My.Computer.FileSystem.FileExists(str_Elemento(1)) Then
+                            programas.Add(linea)
+                        End If
+                    End While
+                End Using
             Catch ex As Exception
             End Try
 
