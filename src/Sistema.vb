@@ -1161,15 +1161,15 @@ fin:
         Try
             Dim nombre As String = Path.GetFileNameWithoutExtension(F).ToLower
             'Buscamos si el juego esta en dicha lista
-            Dim lector As New StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
-            Do Until lector.EndOfStream
-                Dim lin() As String = lector.ReadLine.Split("=")
-                If lin(0) = nombre Then
-                    Tiempo_in_min = lin(1)
-                    Exit Do
-                End If
-            Loop
-            lector.Close()
+            Using lector As New StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
+                Do Until lector.EndOfStream
+                    Dim lin() As String = lector.ReadLine.Split("=")
+                    If lin(0) = nombre Then
+                        Tiempo_in_min = lin(1)
+                        Exit Do
+                    End If
+                Loop
+            End Using
             Tiempo_in_min_RES_f = Tiempo_in_min \ 60
             Tiempo_RES_f = Tiempo_in_min Mod 60
             Tiempo_in_h = Tiempo_in_min_RES_f \ 60
@@ -1192,15 +1192,15 @@ fin:
         Try
             Dim nombre As String = Path.GetFileNameWithoutExtension(F).ToLower
             'Buscamos si el juego esta en dicha lista
-            Dim lector As New StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
-            Do Until lector.EndOfStream
-                Dim lin() As String = lector.ReadLine.Split("=")
-                If lin(0) = nombre Then
-                    Tiempo_in_min = lin(1)
-                    Exit Do
-                End If
-            Loop
-            lector.Close()
+            Using lector As New StreamReader(Sistema.f_timecontrol, System.Text.Encoding.Default, True)
+                Do Until lector.EndOfStream
+                    Dim lin() As String = lector.ReadLine.Split("=")
+                    If lin(0) = nombre Then
+                        Tiempo_in_min = lin(1)
+                        Exit Do
+                    End If
+                Loop
+            End Using
             Return Tiempo_in_min
         Catch ex As Exception
             Return 0
