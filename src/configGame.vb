@@ -371,11 +371,9 @@ Public Class configGame
                                 previewCaratula.Load(tIMAGEN.Text.Replace("\", IO.Path.DirectorySeparatorChar))
                             End If
                             tGENEROS.Text = generos
-                            sr.Close()
                             Return True
                         End If
                     End While
-                    sr.Close()
                 End Using
                 tFILE.Text = F
                 tNOMBRE.Text = normalizar(N)
