@@ -350,6 +350,21 @@ fin:
         End If
         Return str
     End Function
+    'Huella de la contraseña del modo cibercafé: "sal:huella" en hexadecimal en minúsculas (PBKDF2
+    'con SHA-256). Sin sal se toma una nueva al azar; con la sal de una huella guardada sirve para
+    'comprobar una contraseña contra ella.
+    Public Shared Function huellaClave(ByVal clave As String, Optional ByVal sal As String = "") As String
+        If sal = "" Then
+            Dim bytesSal(15) As Byte
+            Using azar As New Security.Cryptography.RNGCryptoServiceProvider()
+                azar.GetBytes(bytesSal)
+            End Using
+            sal = BitConverter.ToString(bytesSal).Replace("-", "").ToLower()
+        End If
+        Using pbkdf2 As New Security.Cryptography.Rfc2898DeriveBytes(clave, Text.Encoding.UTF8.GetBytes(sal), 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return sal & ":" & BitConverter.ToString(pbkdf2.GetBytes(32)).Replace("-", "").ToLower()
+        End Using
+    End Function
     Public Shared Sub actualizarFICHA(ByVal NOM As String, ByVal F_OLD As String, ByVal F_NEW As String, ByVal IMG As String, ByVal GEN As String, ByVal BORRAR_FICHA As Boolean)
         Dim NOMBRES As New ArrayList
         Dim FICHEROS As New ArrayList

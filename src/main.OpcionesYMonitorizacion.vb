@@ -431,7 +431,7 @@ Partial Public Class main
                 While (PANTALLA_PASS.ShowDialog() = Windows.Forms.DialogResult.OK)
                     PASS = PANTALLA_PASS.pass.Text
                     If (PASS <> "") Then
-                        CIBER_ADM_PASS = PASS
+                        CIBER_ADM_PASS = huellaClave(PASS)
                         Me.reiniciar()
                         Exit While
                     Else
@@ -454,7 +454,7 @@ Partial Public Class main
         ' The prompt repeats until the correct password is given or it is cancelled. A correct
         ' password followed by a declined confirmation leaves the mode unchanged.
         While (PANTALLA_PASS.ShowDialog() = Windows.Forms.DialogResult.OK)
-            If (PANTALLA_PASS.pass.Text = Sistema.CIBER_ADM_PASS) Then
+            If (huellaClave(PANTALLA_PASS.pass.Text, CIBER_ADM_PASS.Split(":")(0)) = Sistema.CIBER_ADM_PASS) Then
                 If mybox(4, idioma.traducir("AVISO", False), idioma.traducir("¿Deseas desactivar el modo de ejecución?", False) + vbCr + vbCr + idioma.traducir("Deberás reiniciar el programa.", False)) = True Then
                     CIBER_ADM_PASS = ""
                     Me.reiniciar()

@@ -433,7 +433,13 @@ Partial Public Class main
                     Case "timecontrol"
                         If obj(1) = "enabled" Then goCFG.MONITORIZACION_ACTIVADA.Checked = True Else goCFG.MONITORIZACION_ACTIVADA.Checked = False
                     Case "controlvector"
-                        PASS = DES.CicloDesencriptar(obj(1), "www.vendor.example", 1)
+                        ' Se guarda la huella de la contraseña ("sal:huella"). Un fichero anterior la
+                        ' guarda cifrada con DES (hexadecimal, sin ":"): se descifra y se toma su huella.
+                        PASS = obj(1)
+                        If PASS <> "" And Not PASS.Contains(":") Then
+                            PASS = DES.CicloDesencriptar(PASS, "www.vendor.example", 1)
+                            If PASS <> "" Then PASS = huellaClave(PASS)
+                        End If
                         CIBER_ADM_PASS = PASS
                     Case "autobackup"
                         If obj(1) = "enabled" Then goCFG.BACKUP_AUTOMATICO.Checked = True Else goCFG.BACKUP_AUTOMATICO.Checked = False
@@ -534,8 +540,7 @@ Partial Public Class main
             Else
                 oWriteCfg.WriteLine("TimeControl=Disabled")
             End If
-            Dim PASS As String = DES.CicloEncriptar(CIBER_ADM_PASS, "www.vendor.example", 1)
-            oWriteCfg.WriteLine("ControlVector=" & PASS)
+            oWriteCfg.WriteLine("ControlVector=" & CIBER_ADM_PASS)
 
             If goCFG.OCULTAR_AUTOMATICAMENTE.Checked Then
                 oWriteCfg.WriteLine("AutoHideProgram=Enabled")

@@ -60,14 +60,30 @@ Public Class DatosTests
     Public Sub LaContrasenaDelCibercafeVuelveDelFicheroDeConfiguracion()
         BorrarDatos()
         Sistema.fileDATOS = Sistema.f_juegos
+        ' Un fichero anterior guarda la contraseña cifrada con la clave del programa.
+        Dim cifrada As String = DES.CicloEncriptar("Clave=Secreta", "www.vendor.example", 1)
+        Dim confirmaciones As Integer = 0
         Using d As New Dialogos, m As New main
-            d.Responder(Of ningunjuego)(Sub(n) n.DialogResult = DialogResult.OK)
-            Sistema.CIBER_ADM_PASS = "Clave=Secreta"
             m.guardarCfg()
-            Assert.DoesNotContain("Secreta", File.ReadAllText(Sistema.f_cfg))
-            Sistema.CIBER_ADM_PASS = ""
-            m.cargarCfg()
-            Assert.Equal("Clave=Secreta", Sistema.CIBER_ADM_PASS)
+            File.WriteAllText(Sistema.f_cfg, Text.RegularExpressions.Regex.Replace(File.ReadAllText(Sistema.f_cfg), "ControlVector=[0-9a-f:]*", "ControlVector=" & cifrada))
+            For vuelta As Integer = 1 To 2
+                Sistema.CIBER_ADM_PASS = ""
+                d.Responder(Of ningunjuego)(Sub(n) n.DialogResult = DialogResult.OK)
+                m.cargarCfg()
+                d.Responder(Of passBox)(Sub(p)
+                                            p.pass.Text = "Clave=Secreta"
+                                            p.DialogResult = DialogResult.OK
+                                        End Sub)
+                d.Responder(Of myMsgBox)(Sub(b)
+                                             If b.mensaje.Text.Contains("desactivar") Then confirmaciones += 1
+                                             b.DialogResult = DialogResult.Cancel
+                                         End Sub)
+                m.desactivarModoCiber()
+                m.guardarCfg()
+                Assert.DoesNotContain(cifrada, File.ReadAllText(Sistema.f_cfg))
+            Next
+            Assert.Equal(2, confirmaciones)
+            Assert.Empty(d.Inesperados)
         End Using
         Sistema.CIBER_ADM_PASS = ""
     End Sub
