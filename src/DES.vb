@@ -2,8 +2,8 @@ Imports System.Text
 
 ''' <summary>
 ''' Cifrado DES de textos cortos (nombres de carátulas, listas del servidor y la contraseña del modo
-''' cibercafé de un fichero de configuración anterior). El texto cifrado va en hexadecimal en minúsculas: pasa por ToLower y por un
-''' Split("=") sin cambiar y sirve como nombre de fichero.
+''' cibercafé de un fichero de configuración anterior). El texto cifrado va en hexadecimal en
+''' minúsculas: pasa por ToLower y por un Split("=") sin cambiar y sirve como nombre de fichero.
 ''' </summary>
 Public Class DES
 
